@@ -1,0 +1,663 @@
+Option Strict On
+
+
+
+Partial Public Class 太平洋の嵐３エディターver002
+    Inherits System.Windows.Forms.Form
+
+    Private Sub 科学技術開発データ表示()
+
+        科学技術開発基準アドレス = 科学技術データオリジナルアドレス + データ増加変動第1エリア + データ増加変動第2エリア + データ増加変動第3エリア
+
+        科学技術日本アドレスTextBox.Text = Hex(科学技術開発基準アドレス)
+
+        科学技術米国アドレスTextBox.Text = Hex(科学技術開発基準アドレス + 14)
+
+        Dim 一時変数1 As Integer = 科学技術開発基準アドレス  'リードライトアドレス
+        Dim 一時変数2 As Integer '日本・米国
+        Dim 一時変数3 As Integer '項目
+        For 一時変数2 = 0 To 1
+            For 一時変数3 = 0 To 6
+                科学技術開発データ(一時変数3, 一時変数2) = 数値２バイトリード(一時変数1)
+                一時変数1 = 一時変数1 + 2
+
+            Next 一時変数3
+        Next 一時変数2
+
+        'テキストボックスに書き込み
+        日本磁気魚雷TextBox.Text = CStr(科学技術開発データ(0, 0))
+        科学技術開発データ入力値(0, 0) = 科学技術開発データ(0, 0)
+        日本ＶＴヒューズTextBox.Text = CStr(科学技術開発データ(1, 0))
+        科学技術開発データ入力値(1, 0) = 科学技術開発データ(1, 0)
+        日本レーダーTextBox.Text = CStr(科学技術開発データ(2, 0))
+        科学技術開発データ入力値(2, 0) = 科学技術開発データ(2, 0)
+        日本液化石炭TextBox.Text = CStr(科学技術開発データ(3, 0))
+        科学技術開発データ入力値(3, 0) = 科学技術開発データ(3, 0)
+        日本シュノーケルTextBox.Text = CStr(科学技術開発データ(4, 0))
+        科学技術開発データ入力値(4, 0) = 科学技術開発データ(4, 0)
+        日本ソナーTextBox.Text = CStr(科学技術開発データ(5, 0))
+        科学技術開発データ入力値(5, 0) = 科学技術開発データ(5, 0)
+        日本核兵器TextBox.Text = CStr(科学技術開発データ(6, 0))
+        科学技術開発データ入力値(6, 0) = 科学技術開発データ(6, 0)
+
+        アメリカ磁気魚雷TextBox.Text = CStr(科学技術開発データ(0, 1))
+        科学技術開発データ入力値(0, 1) = 科学技術開発データ(0, 1)
+        アメリカＶＴヒューズTextBox.Text = CStr(科学技術開発データ(1, 1))
+        科学技術開発データ入力値(1, 1) = 科学技術開発データ(1, 1)
+        アメリカレーダーTextBox.Text = CStr(科学技術開発データ(2, 1))
+        科学技術開発データ入力値(2, 1) = 科学技術開発データ(2, 1)
+        アメリカ液化石炭TextBox.Text = CStr(科学技術開発データ(3, 1))
+        科学技術開発データ入力値(3, 1) = 科学技術開発データ(3, 1)
+        アメリカシュノーケルTextBox.Text = CStr(科学技術開発データ(4, 1))
+        科学技術開発データ入力値(4, 1) = 科学技術開発データ(4, 1)
+        アメリカソナーTextBox.Text = CStr(科学技術開発データ(5, 1))
+        科学技術開発データ入力値(5, 1) = 科学技術開発データ(5, 1)
+        アメリカ核兵器TextBox.Text = CStr(科学技術開発データ(6, 1))
+        科学技術開発データ入力値(6, 1) = 科学技術開発データ(6, 1)
+
+        技術差磁気魚雷TextBox.Text = CStr(科学技術開発データ(0, 0) - 科学技術開発データ(0, 1))
+        技術差ＶＴヒューズTextBox.Text = CStr(科学技術開発データ(1, 0) - 科学技術開発データ(1, 1))
+        技術差レーダーTextBox.Text = CStr(科学技術開発データ(2, 0) - 科学技術開発データ(2, 1))
+        技術差液化石炭TextBox.Text = CStr(科学技術開発データ(3, 0) - 科学技術開発データ(3, 1))
+        技術差シュノーケルTextBox.Text = CStr(科学技術開発データ(4, 0) - 科学技術開発データ(4, 1))
+        技術差ソナーTextBox.Text = CStr(科学技術開発データ(5, 0) - 科学技術開発データ(5, 1))
+        技術差核兵器TextBox.Text = CStr(科学技術開発データ(6, 0) - 科学技術開発データ(6, 1))
+
+        科学技術開発残りポイントアドレス = 科学技術開発残りポイントオリジナルアドレス + データ増加変動第1エリア + データ増加変動第2エリア + データ増加変動第3エリア + データ増加変動第4エリア
+
+        Dim 設定値 As Byte = CByte(太平洋の嵐３SaveData(科学技術開発残りポイントアドレス))
+
+        設定値TextBox.Text = CStr(設定値)
+        科学技術開発設定ポイント合計値 = 設定値
+        科学技術開発設定ポイント入力値 = 設定値
+
+        科学技術開発ポイントアドレス = 科学技術開発ポイントオリジナルアドレス + データ増加変動第1エリア + データ増加変動第2エリア + データ増加変動第3エリア
+
+        科学技術ポイントアドレスTextBox.Text = Hex(科学技術開発ポイントアドレス)
+
+        科学技術設定値アドレスTextBox.Text = Hex(科学技術開発残りポイントアドレス)
+
+        一時変数1 = 科学技術開発ポイントアドレス
+        For 一時変数3 = 0 To 6
+            科学技術開発ポイント(一時変数3) = CByte(太平洋の嵐３SaveData(一時変数1))
+            一時変数1 = 一時変数1 + 1
+        Next
+
+        磁気魚雷技術ポイントTextBox.Text = CStr(科学技術開発ポイント(0))
+        ＶＴヒューズ技術ポイントTextBox.Text = CStr(科学技術開発ポイント(1))
+        レーダー技術ポイントTextBox.Text = CStr(科学技術開発ポイント(2))
+        液化石炭技術ポイントTextBox.Text = CStr(科学技術開発ポイント(3))
+        シュノーケル技術ポイントTextBox.Text = CStr(科学技術開発ポイント(4))
+        ソナー技術ポイントTextBox.Text = CStr(科学技術開発ポイント(5))
+        核兵器技術ポイントTextBox.Text = CStr(科学技術開発ポイント(6))
+
+        Dim 残りポイント As Byte
+
+        残りポイント = CByte(設定値 - (科学技術開発ポイント(0) + 科学技術開発ポイント(1) + 科学技術開発ポイント(2) + 科学技術開発ポイント(3) + 科学技術開発ポイント(4) + 科学技術開発ポイント(5) + 科学技術開発ポイント(6)))
+
+        残りポイントTextBox.Text = CStr(残りポイント)
+        科学技術開発残りポイント = CByte(残りポイント)
+
+    End Sub
+
+
+
+
+    '科学技術技術開発データ値をテキストボックスクリックした時の処理
+
+    Private Sub 日本磁気魚雷TextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 日本磁気魚雷TextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(0, 0)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                日本磁気魚雷TextBox.BackColor = Color.Red
+                日本磁気魚雷TextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(0, 0) = CInt(入力数字)
+                技術差磁気魚雷TextBox.Text = CStr(科学技術開発データ入力値(0, 0) - 科学技術開発データ入力値(0, 1))
+                技術差磁気魚雷TextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub 日本ＶＴヒューズTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 日本ＶＴヒューズTextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(1, 0)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                日本ＶＴヒューズTextBox.BackColor = Color.Red
+                日本ＶＴヒューズTextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(1, 0) = CInt(入力数字)
+                技術差ＶＴヒューズTextBox.Text = CStr(科学技術開発データ入力値(1, 0) - 科学技術開発データ入力値(1, 1))
+                技術差ＶＴヒューズTextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub 日本レーダーTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 日本レーダーTextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(2, 0)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                日本レーダーTextBox.BackColor = Color.Red
+                日本レーダーTextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(2, 0) = CInt(入力数字)
+                技術差レーダーTextBox.Text = CStr(科学技術開発データ入力値(2, 0) - 科学技術開発データ入力値(2, 1))
+                技術差レーダーTextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub 日本液化石炭TextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 日本液化石炭TextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(3, 0)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                日本液化石炭TextBox.BackColor = Color.Red
+                日本液化石炭TextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(3, 0) = CInt(入力数字)
+                技術差液化石炭TextBox.Text = CStr(科学技術開発データ入力値(3, 0) - 科学技術開発データ入力値(3, 1))
+                技術差液化石炭TextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+    End Sub
+
+    Private Sub 日本シュノーケルTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 日本シュノーケルTextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(4, 0)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                日本シュノーケルTextBox.BackColor = Color.Red
+                日本シュノーケルTextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(4, 0) = CInt(入力数字)
+                技術差シュノーケルTextBox.Text = CStr(科学技術開発データ入力値(4, 0) - 科学技術開発データ入力値(4, 1))
+                技術差シュノーケルTextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub 日本ソナーTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 日本ソナーTextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(5, 0)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                日本ソナーTextBox.BackColor = Color.Red
+                日本ソナーTextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(5, 0) = CInt(入力数字)
+                技術差ソナーTextBox.Text = CStr(科学技術開発データ入力値(5, 0) - 科学技術開発データ入力値(5, 1))
+                技術差ソナーTextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub 日本核兵器TextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 日本核兵器TextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(6, 0)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                日本核兵器TextBox.BackColor = Color.Red
+                日本核兵器TextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(6, 0) = CInt(入力数字)
+                技術差核兵器TextBox.Text = CStr(科学技術開発データ入力値(6, 0) - 科学技術開発データ入力値(6, 1))
+                技術差核兵器TextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub アメリカ磁気魚雷TextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles アメリカ磁気魚雷TextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(0, 1)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                アメリカ磁気魚雷TextBox.BackColor = Color.Red
+                アメリカ磁気魚雷TextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(0, 1) = CInt(入力数字)
+                技術差磁気魚雷TextBox.Text = CStr(科学技術開発データ入力値(0, 0) - 科学技術開発データ入力値(0, 1))
+                技術差磁気魚雷TextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub アメリカＶＴヒューズTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles アメリカＶＴヒューズTextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(1, 1)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                アメリカＶＴヒューズTextBox.BackColor = Color.Red
+                アメリカＶＴヒューズTextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(1, 1) = CInt(入力数字)
+                技術差ＶＴヒューズTextBox.Text = CStr(科学技術開発データ入力値(1, 0) - 科学技術開発データ入力値(1, 1))
+                技術差ＶＴヒューズTextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub アメリカレーダーTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles アメリカレーダーTextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(2, 1)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                アメリカレーダーTextBox.BackColor = Color.Red
+                アメリカレーダーTextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(2, 1) = CInt(入力数字)
+                技術差レーダーTextBox.Text = CStr(科学技術開発データ入力値(2, 0) - 科学技術開発データ入力値(2, 1))
+                技術差レーダーTextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub アメリカ液化石炭TextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles アメリカ液化石炭TextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(3, 1)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                アメリカ液化石炭TextBox.BackColor = Color.Red
+                アメリカ液化石炭TextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(3, 1) = CInt(入力数字)
+                技術差液化石炭TextBox.Text = CStr(科学技術開発データ入力値(3, 0) - 科学技術開発データ入力値(3, 1))
+                技術差液化石炭TextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub アメリカシュノーケルTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles アメリカシュノーケルTextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(4, 1)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                アメリカシュノーケルTextBox.BackColor = Color.Red
+                アメリカシュノーケルTextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(4, 1) = CInt(入力数字)
+                技術差シュノーケルTextBox.Text = CStr(科学技術開発データ入力値(4, 0) - 科学技術開発データ入力値(4, 1))
+                技術差シュノーケルTextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub アメリカソナーTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles アメリカソナーTextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(5, 1)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                アメリカソナーTextBox.BackColor = Color.Red
+                アメリカソナーTextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(5, 1) = CInt(入力数字)
+                技術差ソナーTextBox.Text = CStr(科学技術開発データ入力値(5, 0) - 科学技術開発データ入力値(5, 1))
+                技術差ソナーTextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub アメリカ核兵器TextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles アメリカ核兵器TextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = 科学技術開発データ入力値(6, 1)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+        数値入力フォーム.ＭＡＸ入力数字 = 9999
+        数値入力フォーム.入力以前の数値 = 入力数字
+        数値入力フォーム.泊地無限フラッグ = 0
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+
+                アメリカ核兵器TextBox.BackColor = Color.Red
+                アメリカ核兵器TextBox.Text = CStr(入力数字)
+                科学技術開発データ入力値(6, 1) = CInt(入力数字)
+                技術差核兵器TextBox.Text = CStr(科学技術開発データ入力値(6, 0) - 科学技術開発データ入力値(6, 1))
+                技術差核兵器TextBox.BackColor = Color.Red
+                科学技術開発表示数値変更フラッグ = 1
+
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub 設定値TextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 設定値TextBox.MouseClick
+
+        科学技術開発メッセージTextBox.Text = ""
+        入力数字 = CInt(科学技術開発設定ポイント入力値)
+        Dim 入力数字一時記憶 As Integer = 入力数字
+
+        Dim 数値入力フォーム As New 数値入力フォームver002()
+        数値入力フォーム.Opener = Me
+        FormNumber = 2
+        数値入力フォーム.FormNumber = CByte(FormNumber)
+
+        数値入力フォーム.ＭＡＸ入力数字 = 63
+
+        数値入力フォーム.入力以前の数値 = 入力数字
+
+        数値入力フォーム.泊地無限フラッグ = 254
+
+        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+            If 入力数字 <> 入力数字一時記憶 Then
+
+                設定値TextBox.BackColor = Color.Red
+                設定値TextBox.Text = CStr(入力数字)
+                科学技術開発設定ポイント入力値 = CByte(入力数字)
+
+                '残りポイントテキストボックス書き込み
+                入力数字一時記憶 = CInt((入力数字 - (科学技術開発ポイント(0) + 科学技術開発ポイント(1) + 科学技術開発ポイント(2) + 科学技術開発ポイント(3) + 科学技術開発ポイント(4) + 科学技術開発ポイント(5) + 科学技術開発ポイント(6))))
+                残りポイントTextBox.Text = CStr(入力数字一時記憶)
+                科学技術開発残りポイント = CByte(入力数字一時記憶)
+                科学技術開発表示数値変更フラッグ = 1
+
+            End If
+
+        End If
+
+    End Sub
+
+
+    Private Sub 磁気魚雷技術ポイントTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 磁気魚雷技術ポイントTextBox.MouseClick
+
+        Dim 入力値最大値 As Integer
+
+        科学技術開発メッセージTextBox.Text = ""
+
+        If (科学技術開発残りポイント > 0) OrElse (科学技術開発ポイント(0) <> 0) Then
+
+            入力値最大値 = 科学技術開発残りポイント + 科学技術開発ポイント(0)
+
+            If 入力値最大値 >= 9 Then
+                入力値最大値 = 9
+            End If
+
+            入力数字 = 科学技術開発ポイント(0)
+            Dim 入力数字一時記憶 As Integer = 入力数字
+
+
+            Dim 数値入力フォーム As New 数値入力フォームver002()
+            数値入力フォーム.Opener = Me
+            FormNumber = 2
+            数値入力フォーム.FormNumber = CByte(FormNumber)
+            数値入力フォーム.ＭＡＸ入力数字 = 入力値最大値
+            数値入力フォーム.入力以前の数値 = 入力数字
+            数値入力フォーム.泊地無限フラッグ = 0
+
+            If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+
+                If 入力数字 <> 入力数字一時記憶 Then
+
+                    磁気魚雷技術ポイントTextBox.BackColor = Color.Red
+                    磁気魚雷技術ポイントTextBox.Text = CStr(入力数字)
+
+                    If 入力数字 < 入力数字一時記憶 Then
+                        入力値最大値 = 入力数字一時記憶 - 入力数字 + 科学技術開発残りポイント
+                    Else
+                        入力値最大値 = 科学技術開発残りポイント - (入力数字 - 入力数字一時記憶)
+                    End If
+
+                    残りポイントTextBox.Text = CStr(入力値最大値)
+                    科学技術開発残りポイント = CByte(入力値最大値)
+                    科学技術開発ポイント(0) = CByte(入力数字)
+                    科学技術開発表示数値変更フラッグ = 1
+
+                End If
+
+            End If
+
+        Else
+            科学技術開発メッセージTextBox.Text = "割り振る技術ポイントがありません"
+        End If
+
+
+    End Sub
+
+
+End Class
