@@ -19,7 +19,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 999999
 
         tmp = 数値４バイトリード(根拠地インデックス + 298)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("鉄鉱石TextBox", tmp, 入力最大数)
         鉄鉱石入力値 = tmp
 
     End Sub
@@ -28,7 +28,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 999999
 
         tmp = 数値４バイトリード(根拠地インデックス + 306)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("ボーキサイトTextBox", tmp, 入力最大数)
         ボーキサイト入力値 = tmp
 
     End Sub
@@ -37,7 +37,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 999999
 
         tmp = 数値４バイトリード(根拠地インデックス + 302)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("石炭TextBox", tmp, 入力最大数)
         石炭入力値 = tmp
 
     End Sub
@@ -46,7 +46,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 999999
 
         tmp = 数値４バイトリード(根拠地インデックス + 322)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("弾薬TextBox", tmp, 入力最大数)
         弾薬入力値 = tmp
 
     End Sub
@@ -55,7 +55,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 999999
 
         tmp = 数値４バイトリード(根拠地インデックス + 326)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("重油TextBox", tmp, 入力最大数)
         重油入力値 = tmp
 
     End Sub
@@ -64,7 +64,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 999999
 
         tmp = 数値４バイトリード(根拠地インデックス + 330)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("ガソリンTextBox", tmp, 入力最大数)
         ガソリン入力値 = tmp
 
     End Sub
@@ -73,7 +73,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 999999
 
         tmp = 数値４バイトリード(根拠地インデックス + 314)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("鉄TextBox", tmp, 入力最大数)
         鉄入力値 = tmp
 
     End Sub
@@ -82,7 +82,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 999999
 
         tmp = 数値４バイトリード(根拠地インデックス + 318)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("アルミTextBox", tmp, 入力最大数)
         アルミ入力値 = tmp
 
     End Sub
@@ -91,7 +91,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 9999
 
         tmp = 数値２バイトリード(根拠地インデックス + 340)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("戦闘機練度４TextBox", tmp, 入力最大数)
         戦闘機練度４入力値 = tmp
 
     End Sub
@@ -100,7 +100,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 9999
 
         tmp = 数値２バイトリード(根拠地インデックス + 338)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("戦闘機練度３TextBox", tmp, 入力最大数)
         戦闘機練度３入力値 = tmp
 
     End Sub
@@ -109,7 +109,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 9999
 
         tmp = 数値２バイトリード(根拠地インデックス + 336)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("戦闘機練度２TextBox", tmp, 入力最大数)
         戦闘機練度２入力値 = tmp
 
     End Sub
@@ -117,7 +117,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim tmp As UInteger = 数値２バイトリード(根拠地インデックス + 334)
         Dim 入力最大数 As Integer = 9999
 
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("戦闘機練度１TextBox", tmp, 入力最大数)
         戦闘機練度１入力値 = tmp
 
     End Sub
@@ -126,7 +126,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 9999
 
         tmp = 数値２バイトリード(根拠地インデックス + 348)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("爆撃機練度４TextBox", tmp, 入力最大数)
         爆撃機練度４入力値 = tmp
 
     End Sub
@@ -135,7 +135,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 9999
 
         tmp = 数値２バイトリード(根拠地インデックス + 346)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("爆撃機練度３TextBox", tmp, 入力最大数)
         爆撃機練度３入力値 = tmp
 
     End Sub
@@ -144,7 +144,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 9999
 
         tmp = 数値２バイトリード(根拠地インデックス + 344)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("爆撃機練度２TextBox", tmp, 入力最大数)
         爆撃機練度２入力値 = tmp
 
     End Sub
@@ -153,7 +153,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim 入力最大数 As Integer = 9999
 
         tmp = 数値２バイトリード(根拠地インデックス + 342)
-        タブ１表示("", tmp, 入力最大数)
+        タブ１表示("爆撃機練度１TextBox", tmp, 入力最大数)
         爆撃機練度１入力値 = tmp
 
     End Sub

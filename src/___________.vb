@@ -1086,7 +1086,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
         '食料
         unit = 数値４バイトリード(根拠地インデックス + 310)
-        Call タブ１表示("", unit, max)
+        Call タブ１表示("食料TextBox", unit, max)
         食料入力値 = unit
 
     End Sub
@@ -1099,7 +1099,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim max As Integer
         max = 999999
         unit = 数値４バイトリード(根拠地インデックス + 294)
-        Call タブ１表示("", unit, max)
+        Call タブ１表示("原油TextBox", unit, max)
         原油入力値 = unit
 
     End Sub

@@ -192,6 +192,87 @@ Partial Public Class 太平洋の嵐３エディターver002
         航空機整備ライン整備4TextBox.Clear()
         航空機整備ライン整備5TextBox.Clear()
     End Sub
+    Private Sub 航空機各整備ライン数値表示()
+        航空機整備ライン整備0TextBox.Text = CStr(航空機整備バッファライン(2, カーソルの位置_ｙ))
+        航空機整備ライン整備1TextBox.Text = CStr(航空機整備バッファライン(3, カーソルの位置_ｙ))
+        航空機整備ライン整備2TextBox.Text = CStr(航空機整備バッファライン(4, カーソルの位置_ｙ))
+        航空機整備ライン整備3TextBox.Text = CStr(航空機整備バッファライン(5, カーソルの位置_ｙ))
+        航空機整備ライン整備4TextBox.Text = CStr(航空機整備バッファライン(6, カーソルの位置_ｙ))
+        航空機整備ライン整備5TextBox.Text = CStr(航空機整備バッファライン(7, カーソルの位置_ｙ))
+    End Sub
+    ''' <summary>
+    ''' Reads the 16 lines of the chosen base, the inverse of 根拠地航空機整備データ変更: from
+    ''' 根拠地インデックス + 46, each line is its aircraft ID (1 byte, 255 = empty line) then seven
+    ''' 2-byte counts (operational, then maintenance phases 1 to 6).
+    ''' </summary>
+    Private Sub 整備航空機データセット()
+        Dim Ｘ座標 As Integer
+        Dim 行数 As Integer
+        Dim カウンター As Integer
+
+        Ｘ座標 = 根拠地インデックス + 46
+        カウンター = 0
+        Do
+            航空機整備ライン(0, カウンター) = 数値１バイトリード(Ｘ座標)
+            Ｘ座標 = Ｘ座標 + 1
+            行数 = 1
+            Do
+                航空機整備ライン(行数, カウンター) = 数値２バイトリード(Ｘ座標)
+                Ｘ座標 = Ｘ座標 + 2
+                行数 = 行数 + 1
+            Loop Until 行数 > 7
+            カウンター = カウンター + 1
+        Loop Until カウンター > 15
+    End Sub
+    ''' <summary>
+    ''' Rebuilds the working buffer from 航空機整備ライン, so any pending edit is dropped. Row 9 is the
+    ''' line's needing-repair sum, and rows 8 and 10 start at 0.
+    ''' </summary>
+    Private Sub 航空機整備稼動航空機表示()
+        Call 選択TextBoxラインカラーbox初期化()
+        For ライン As Integer = 0 To 15
+            For 行数 As Integer = 0 To 7
+                航空機整備バッファライン(行数, ライン) = 航空機整備ライン(行数, ライン)
+            Next
+            航空機整備バッファライン(8, ライン) = 0
+            航空機整備バッファライン(9, ライン) = 航空機整備ライン要整備機数合計計算(ライン)
+            航空機整備バッファライン(10, ライン) = 0
+            For 列 As Integer = 0 To 2
+                Call TextBox１ラインバックカラー表示(列, ライン, 選択TextBoxラインカラーbox(列, ライン))
+            Next
+            Call ラベルラインバックカラー表示(ライン, 1)
+            If 航空機整備バッファライン(0, ライン) <> 255 Then
+                Call 航空機名TextBox１ライン表示(ライン, 航空機整備航空機名取得(航空機整備バッファライン(0, ライン)))
+                Call TextBox１ライン数値表示(ライン, 航空機整備バッファライン(1, ライン), 0)
+                Call TextBox１ライン数値表示(ライン, 航空機整備バッファライン(9, ライン), 1)
+            Else
+                Call 航空機名TextBox１ライン表示(ライン, "")
+                Call 稼動機数TextBox１ライン数値クリア(ライン)
+                Call 要整備機数TextBox１ライン数値クリア(ライン)
+            End If
+        Next
+        Call 航空機各整備ライン数値表示クリア()
+        Call 航空機各整備ラインバックカラー表示(1)
+    End Sub
+    ''' <summary>
+    ''' Packs the buffer before it is written: occupied lines first in their order, empty (255)
+    ''' lines last. All 11 rows of a line move together.
+    ''' </summary>
+    Private Sub 並べ替え()
+        Dim 並べ替えバッファ(11 - 1, 16 - 1) As Integer
+        Dim 格納先 As Integer = 0
+        For 空き As Integer = 0 To 1
+            For ライン As Integer = 0 To 15
+                If (航空機整備バッファライン(0, ライン) = 255) = (空き = 1) Then
+                    For 行数 As Integer = 0 To 10
+                        並べ替えバッファ(行数, 格納先) = 航空機整備バッファライン(行数, ライン)
+                    Next
+                    格納先 = 格納先 + 1
+                End If
+            Next
+        Next
+        Array.Copy(並べ替えバッファ, 航空機整備バッファライン, 並べ替えバッファ.Length)
+    End Sub
     ''' <summary>
     ''' 1 is the colour number that the display methods map to フォームバックカラー. The array covers 3
     ''' columns by 16 rows.

@@ -29,6 +29,8 @@ Partial Public Class 太平洋の嵐３エディターver002
 
     Public 根拠地航空機整備表示数値変更フラッグ As Integer = 0
 
+    Public Const OFF As Integer = 0
+
     Public 太平洋マップ As Integer = 0
 
     Public 支配国名(5 - 1) As String

@@ -5,6 +5,33 @@ Partial Public Class 太平洋の嵐３エディターver002
 #Region "航空機初期設定"
 
     ''' <summary>
+    ''' Drops pending edits and lists all 81 aircraft with both filters off. The boxes locked by
+    ''' 航空機性能変更受付拒否 are enabled again.
+    ''' </summary>
+    Private Sub 航空機性能変更ver001_Load()
+        航空機性能変更メッセージTextBox.Text = ""
+        航空機性能変更表示数値変更フラッグ = 0
+        Call 航空機性能変更フラッグ_クリア()
+        航空機性能変更軍フィルターCheckBox.Checked = False
+        航空機性能変更機種フィルターCheckBox.Checked = False
+        航空機性能変更軍フィルターチェック = 0
+        航空機性能変更機種フィルターチェック = 0
+        航空機性能変更軍ComboBox.DropDownStyle = ComboBoxStyle.Simple
+        航空機性能変更軍ComboBox.Items.Clear()
+        航空機性能変更軍ComboBox.Items.Insert(0, "海軍機")
+        航空機性能変更軍ComboBox.Items.Insert(1, "陸軍機")
+        航空機性能変更軍ComboBox.ResetText()
+        Call 航空機性能変更機種セット()
+        Call 航空機名データセット(0, 0, 0)
+        Call 航空機性能変更画面クリア()
+        航空機性能変更航空機名称ComboBox.Enabled = True
+        航空機性能変更機種フィルターCheckBox.Enabled = True
+        航空機性能変更軍フィルターCheckBox.Enabled = True
+        航空機性能変更機種ComboBox.Enabled = True
+        航空機性能変更軍ComboBox.Enabled = True
+    End Sub
+
+    ''' <summary>
     ''' These are three parallel rows: row 0 holds every type, row 1 navy types and row 2 army
     ''' types. 機種(r, i) and 機種コード(r, i) must stay paired, because the type combo's SelectedIndex is
     ''' used as i to fetch the code. Empty names carry code 0 and are never listed. Codes need not

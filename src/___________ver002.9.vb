@@ -622,4 +622,109 @@ Partial Public Class 太平洋の嵐３エディターver002
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
     End Sub
+
+    ''' <summary>
+    ''' 決定: with pending edits (flag 1), writes the edited values into the chosen record, unlocks the
+    ''' pickers and shows the record again from the data. Without pending edits nothing is written.
+    ''' </summary>
+    Private Sub 航空機性能変更ＯＫButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 航空機性能変更ＯＫButton.Click
+        航空機性能変更メッセージTextBox.Text = ""
+        If 航空機性能変更表示数値変更フラッグ = 1 Then
+            Call 航空機性能変更データ変更()
+            Call 航空機性能変更フラッグ_クリア()
+            航空機性能変更航空機名称ComboBox.Enabled = True
+            航空機性能変更機種フィルターCheckBox.Enabled = True
+            航空機性能変更軍フィルターCheckBox.Enabled = True
+            航空機性能変更機種ComboBox.Enabled = True
+            航空機性能変更軍ComboBox.Enabled = True
+            航空機性能変更表示数値変更フラッグ = 0
+            Call 航空機性能変更画面表示()
+            航空機性能変更メッセージTextBox.Text = "データを修正しました"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Drops pending edits: boxes white, pickers unlocked, and the chosen record shown again from the data.
+    ''' </summary>
+    Private Sub 航空機性能変更キャンセルButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 航空機性能変更キャンセルButton.Click
+        航空機性能変更メッセージTextBox.Text = ""
+        Call 航空機性能変更フラッグ_クリア()
+        航空機性能変更航空機名称ComboBox.Enabled = True
+        航空機性能変更機種フィルターCheckBox.Enabled = True
+        航空機性能変更軍フィルターCheckBox.Enabled = True
+        航空機性能変更機種ComboBox.Enabled = True
+        航空機性能変更軍ComboBox.Enabled = True
+        航空機性能変更表示数値変更フラッグ = 0
+        ' The display reads 航空機名動的インデックス, which is only valid with an aircraft chosen.
+        If 航空機性能変更航空機名称ComboBox.SelectedIndex <> -1 Then
+            Call 航空機性能変更画面表示()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes every stat back at the offset and width its display method reads. Unchanged fields
+    ''' write back the value just read, so writing them all is the same as writing only the red ones,
+    ''' and does not depend on the box colours (which the hover handlers also change).
+    ''' </summary>
+    Private Sub 航空機性能変更データ変更()
+        Dim 起点 As Integer = 航空機名動的インデックス
+        ' Bytes +1 and +2 each pack two ratings: 爆 in the high nibble, 戦 in the low one.
+        データ１バイトライト(起点 + &H1, 航空機性能変更攻爆入力値 * &H10 + 航空機性能変更攻戦入力値)
+        データ１バイトライト(起点 + &H2, 航空機性能変更防爆入力値 * &H10 + 航空機性能変更防戦入力値)
+        ' The " km/h" in the speed box is text only; the stored value is the bare number.
+        データ２バイトライト(起点 + &H17, 航空機性能変更速度入力値)
+        データ１バイトライト(起点 + &H19, 航空機性能変更鉄入力値)
+        データ１バイトライト(起点 + &H1A, 航空機性能変更アルミ入力値)
+        データ１バイトライト(起点 + &H1B, 航空機性能変更生産入力値)
+        データ２バイトライト(起点 + &H1C, 航空機性能変更必要完成度入力値)
+        データ２バイトライト(起点 + &H1E, 航空機性能変更整備入力値)
+        航空機性能変更任務データ変更(起点 + &H26, 移動爆弾入力値, 移動弾数入力値, 移動命中入力値, 移動航続距離入力値, 移動ガソリン入力値, 移動高々度性能入力値)
+        航空機性能変更任務データ変更(起点 + &H30, 偵察爆弾入力値, 偵察弾数入力値, 偵察命中入力値, 偵察航続距離入力値, 偵察ガソリン入力値, 偵察高々度性能入力値)
+        航空機性能変更任務データ変更(起点 + &H3A, 装備１爆弾入力値, 装備１弾数入力値, 装備１命中入力値, 装備１航続距離入力値, 装備１ガソリン入力値, 装備１高々度性能入力値)
+        航空機性能変更任務データ変更(起点 + &H44, 装備２爆弾入力値, 装備２弾数入力値, 装備２命中入力値, 装備２航続距離入力値, 装備２ガソリン入力値, 装備２高々度性能入力値)
+        航空機性能変更任務データ変更(起点 + &H4E, 哨戒爆弾入力値, 哨戒弾数入力値, 哨戒命中入力値, 哨戒航続距離入力値, 哨戒ガソリン入力値, 哨戒高々度性能入力値)
+    End Sub
+
+    ''' <summary>
+    ''' One ten-byte mission block: 爆弾, 弾数, 命中 and 航続距離 two bytes each, then ガソリン and 高々度性能 one byte each.
+    ''' </summary>
+    Private Sub 航空機性能変更任務データ変更(ByVal 任務アドレス As Integer, ByVal 爆弾 As Integer, ByVal 弾数 As Integer, ByVal 命中 As Integer, ByVal 航続距離 As Integer, ByVal ガソリン As Integer, ByVal 高々度性能 As Integer)
+        データ２バイトライト(任務アドレス, 爆弾)
+        データ２バイトライト(任務アドレス + 2, 弾数)
+        データ２バイトライト(任務アドレス + 4, 命中)
+        データ２バイトライト(任務アドレス + 6, 航続距離)
+        データ１バイトライト(任務アドレス + 8, ガソリン)
+        データ１バイトライト(任務アドレス + 9, 高々度性能)
+    End Sub
+
+    ''' <summary>
+    ''' Hover highlight for the stat boxes: the colour is remembered in TextBoxバックカラー1 and GreenYellow
+    ''' shown; MouseLeave puts the remembered colour back.
+    ''' </summary>
+    Private Sub 航空機性能変更TextBox_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            航空機性能変更速度TextBox.MouseEnter, 航空機性能変更鉄TextBox.MouseEnter, 航空機性能変更アルミTextBox.MouseEnter,
+            航空機性能変更生産TextBox.MouseEnter, 航空機性能変更整備TextBox.MouseEnter, 航空機性能変更必要完成度TextBox.MouseEnter,
+            航空機性能変更攻戦TextBox.MouseEnter, 航空機性能変更攻爆TextBox.MouseEnter, 航空機性能変更防戦TextBox.MouseEnter, 航空機性能変更防爆TextBox.MouseEnter,
+            移動爆弾TextBox.MouseEnter, 移動弾数TextBox.MouseEnter, 移動命中TextBox.MouseEnter, 移動航続距離TextBox.MouseEnter, 移動ガソリンTextBox.MouseEnter, 移動高々度性能TextBox.MouseEnter,
+            偵察爆弾TextBox.MouseEnter, 偵察弾数TextBox.MouseEnter, 偵察命中TextBox.MouseEnter, 偵察航続距離TextBox.MouseEnter, 偵察ガソリンTextBox.MouseEnter, 偵察高々度性能TextBox.MouseEnter,
+            装備１爆弾TextBox.MouseEnter, 装備１弾数TextBox.MouseEnter, 装備１命中TextBox.MouseEnter, 装備１航続距離TextBox.MouseEnter, 装備１ガソリンTextBox.MouseEnter, 装備１高々度性能TextBox.MouseEnter,
+            装備２爆弾TextBox.MouseEnter, 装備２弾数TextBox.MouseEnter, 装備２命中TextBox.MouseEnter, 装備２航続距離TextBox.MouseEnter, 装備２ガソリンTextBox.MouseEnter, 装備２高々度性能TextBox.MouseEnter,
+            哨戒爆弾TextBox.MouseEnter, 哨戒弾数TextBox.MouseEnter, 哨戒命中TextBox.MouseEnter, 哨戒航続距離TextBox.MouseEnter, 哨戒ガソリンTextBox.MouseEnter, 哨戒高々度性能TextBox.MouseEnter
+        Dim 対象TextBox As TextBox = CType(sender, TextBox)
+        TextBoxバックカラー1 = 対象TextBox.BackColor
+        対象TextBox.BackColor = Color.GreenYellow
+    End Sub
+    ' 哨戒高々度性能 and 必要完成度 have their own MouseLeave handlers.
+    Private Sub 航空機性能変更TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            航空機性能変更速度TextBox.MouseLeave, 航空機性能変更鉄TextBox.MouseLeave, 航空機性能変更アルミTextBox.MouseLeave,
+            航空機性能変更生産TextBox.MouseLeave, 航空機性能変更整備TextBox.MouseLeave,
+            航空機性能変更攻戦TextBox.MouseLeave, 航空機性能変更攻爆TextBox.MouseLeave, 航空機性能変更防戦TextBox.MouseLeave, 航空機性能変更防爆TextBox.MouseLeave,
+            移動爆弾TextBox.MouseLeave, 移動弾数TextBox.MouseLeave, 移動命中TextBox.MouseLeave, 移動航続距離TextBox.MouseLeave, 移動ガソリンTextBox.MouseLeave, 移動高々度性能TextBox.MouseLeave,
+            偵察爆弾TextBox.MouseLeave, 偵察弾数TextBox.MouseLeave, 偵察命中TextBox.MouseLeave, 偵察航続距離TextBox.MouseLeave, 偵察ガソリンTextBox.MouseLeave, 偵察高々度性能TextBox.MouseLeave,
+            装備１爆弾TextBox.MouseLeave, 装備１弾数TextBox.MouseLeave, 装備１命中TextBox.MouseLeave, 装備１航続距離TextBox.MouseLeave, 装備１ガソリンTextBox.MouseLeave, 装備１高々度性能TextBox.MouseLeave,
+            装備２爆弾TextBox.MouseLeave, 装備２弾数TextBox.MouseLeave, 装備２命中TextBox.MouseLeave, 装備２航続距離TextBox.MouseLeave, 装備２ガソリンTextBox.MouseLeave, 装備２高々度性能TextBox.MouseLeave,
+            哨戒爆弾TextBox.MouseLeave, 哨戒弾数TextBox.MouseLeave, 哨戒命中TextBox.MouseLeave, 哨戒航続距離TextBox.MouseLeave, 哨戒ガソリンTextBox.MouseLeave
+        Dim 対象TextBox As TextBox = CType(sender, TextBox)
+        対象TextBox.BackColor = CType(TextBoxバックカラー1, Color)
+    End Sub
 End Class

@@ -597,8 +597,8 @@ Public Class 数値入力フォームver002
                     If 泊地無限フラッグ = 254 Then
 
                         ' The new total may not drop below the points already allotted across the
-                        ' six 科学技術開発ポイント entries; with entries 10, 20, 0, 0, 5 and 5 the floor is
-                        ' 40, so 39 is refused and the dialog stays open.
+                        ' seven 科学技術開発ポイント entries; with entries 10, 20, 0, 0, 5, 5 and 0 the floor
+                        ' is 40, so 39 is refused and the dialog stays open.
                         If 合計数字 < 太平洋の嵐３.科学技術開発ポイント(0) _
                         + _
                         太平洋の嵐３.科学技術開発ポイント(1) _
@@ -610,6 +610,8 @@ Public Class 数値入力フォームver002
                         太平洋の嵐３.科学技術開発ポイント(4) _
                         + _
                         太平洋の嵐３.科学技術開発ポイント(5) _
+                        + _
+                        太平洋の嵐３.科学技術開発ポイント(6) _
                         Then
 
                             MsgBox("使用しているポイントの合計より小さくしないで")

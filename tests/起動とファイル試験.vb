@@ -1,0 +1,77 @@
+Public Class 起動とファイル試験
+    Inherits 試験の土台
+
+    <Fact>
+    Public Sub 起動するとページは使えない()
+        Assert.True(画面.Visible)
+        Assert.False(画面.TabControl1.Enabled)
+        Assert.Equal(5, 画面.TabControl1.TabPages.Count)
+    End Sub
+
+    <Fact>
+    Public Sub サンプルセーブを開くとシナリオ名が出てページが使える()
+        サンプルを開く()
+        Assert.Empty(受けた文)
+        Assert.Equal("シナリオ名 ： グランドキャンペーン", 画面.ToolStripTextBox4.Text)
+        Assert.Equal("セーブファイル名 ： SAVE01.DAT", 画面.ToolStripTextBox3.Text)
+        Assert.True(画面.TabControl1.Enabled)
+        Assert.True(画面.根拠地ComboBox.Items.Count > 0)
+        Assert.Equal(989625, 保存データ().Length)
+    End Sub
+
+    <Fact>
+    Public Sub 開くはセーブでないものを断る()
+        Dim 名前違い = Path.Combine(フォルダ, "GAME01.DAT")
+        File.Copy(セーブ作成("SAVE01.DAT"), 名前違い)
+        開く(名前違い)
+        Assert.Equal({"ゲームのセーブデータとは違うようです"}, 受けた文)
+        Assert.False(画面.TabControl1.Enabled)
+
+        受けた文.Clear()
+        Dim 小さい = セーブ作成("SAVE02.DAT")
+        Using s = File.Open(小さい, FileMode.Open)
+            s.SetLength(989624)
+        End Using
+        開く(小さい)
+        Assert.Equal({"ファイルサイズが小さいのでこのプログラムでは扱えない"}, 受けた文)
+
+        受けた文.Clear()
+        Dim 端数 = セーブ作成("SAVE03.DAT")
+        Using s = File.Open(端数, FileMode.Open)
+            s.SetLength(989625 + 8)
+        End Using
+        開く(端数)
+        Assert.Equal({"データの増加サイズが16バイトの倍数ではないのでこのプログラムでは扱えない"}, 受けた文)
+
+        受けた文.Clear()
+        開く(セーブ作成("SAVE04.DAT", "架空の作戦"))
+        Assert.Equal({"ゲームのシナリオ名が確認できません"}, 受けた文)
+        Assert.False(画面.TabControl1.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub 上書き保存はデータをそのまま書く()
+        Dim パス = サンプルを開く()
+        保存データ()(100) = 77
+        画面.上書き保存SToolStripMenuItem1.PerformClick()
+        Assert.Equal(保存データ(), File.ReadAllBytes(パス))
+    End Sub
+
+    <Fact>
+    Public Sub 名前を付けて保存はDATの名前にだけ書く()
+        サンプルを開く()
+        保存データ()(100) = 55
+        Dim 新しい = Path.Combine(フォルダ, "SAVE09.DAT")
+        ファイルダイアログ応答(新しい)
+        画面.名前を付けて保存AToolStripMenuItem1.PerformClick()
+        Assert.Equal(保存データ(), File.ReadAllBytes(新しい))
+
+        Dim 違う = Path.Combine(フォルダ, "SAVE10.TXT")
+        ファイルダイアログ応答(違う)
+        MsgBox応答(受けた文)
+        画面.名前を付けて保存AToolStripMenuItem1.PerformClick()
+        Assert.Equal({"拡張子がＤＡＴではない"}, 受けた文)
+        Assert.False(File.Exists(違う))
+    End Sub
+
+End Class
