@@ -485,13 +485,13 @@ Partial Class 太平洋の嵐３エディターver002
         '
         Me.ToolStripTextBox3.Name = "ToolStripTextBox3"
         Me.ToolStripTextBox3.ReadOnly = True
-        Me.ToolStripTextBox3.Size = New System.Drawing.Size(180, 21)
+        Me.ToolStripTextBox3.Size = New System.Drawing.Size(150, 21)
         '
         'ToolStripTextBox4
         '
         Me.ToolStripTextBox4.Name = "ToolStripTextBox4"
         Me.ToolStripTextBox4.ReadOnly = True
-        Me.ToolStripTextBox4.Size = New System.Drawing.Size(220, 21)
+        Me.ToolStripTextBox4.Size = New System.Drawing.Size(180, 21)
         '
         '太平洋の嵐３エディターver002
         '

@@ -224,9 +224,9 @@ Partial Public Class 太平洋の嵐３エディターver002
     End Sub
 
     ''' <summary>
-    ''' Weather activation switch. It marks a change when the box differs from 天候作動スイッチ初期状態 and
-    ''' clears the mark when the box matches it again. The save byte itself is written only by
-    ''' 天候データ変更.
+    ''' Weather activation switch. It marks a change when the box differs from 天候作動スイッチ初期状態;
+    ''' matching it again keeps the mark, which other pending changes may need. The save byte itself
+    ''' is written only by 天候データ変更.
     ''' </summary>
     Private Sub 天候作動スイッチCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 天候作動スイッチCheckBox.CheckedChanged
         Dim tennkou_change_data As Byte
@@ -247,7 +247,6 @@ Partial Public Class 太平洋の嵐３エディターver002
             ' in step with the box color.
             TextBoxバックカラー1 = Color.Red
         Else
-            天候選択表示数値変更フラッグ = 0
             天候作動スイッチCheckBox.BackColor = フォームバックカラー
             TextBoxバックカラー1 = フォームバックカラー
         End If
@@ -283,7 +282,6 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候表示スイッチCheckBox.BackColor = Color.Red
             TextBoxバックカラー1 = Color.Red
         Else
-            天候選択表示数値変更フラッグ = 0
             天候表示スイッチCheckBox.BackColor = フォームバックカラー
             TextBoxバックカラー1 = フォームバックカラー
         End If
