@@ -605,20 +605,49 @@ Partial Public Class 太平洋の嵐３エディターver002
 
 
     Private Sub 磁気魚雷技術ポイントTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 磁気魚雷技術ポイントTextBox.MouseClick
+        技術ポイント入力(0, 磁気魚雷技術ポイントTextBox)
+    End Sub
+
+    Private Sub ＶＴヒューズ技術ポイントTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles ＶＴヒューズ技術ポイントTextBox.MouseClick
+        技術ポイント入力(1, ＶＴヒューズ技術ポイントTextBox)
+    End Sub
+
+    Private Sub レーダー技術ポイントTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles レーダー技術ポイントTextBox.MouseClick
+        技術ポイント入力(2, レーダー技術ポイントTextBox)
+    End Sub
+
+    Private Sub 液化石炭技術ポイントTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 液化石炭技術ポイントTextBox.MouseClick
+        技術ポイント入力(3, 液化石炭技術ポイントTextBox)
+    End Sub
+
+    Private Sub シュノーケル技術ポイントTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles シュノーケル技術ポイントTextBox.MouseClick
+        技術ポイント入力(4, シュノーケル技術ポイントTextBox)
+    End Sub
+
+    Private Sub ソナー技術ポイントTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles ソナー技術ポイントTextBox.MouseClick
+        技術ポイント入力(5, ソナー技術ポイントTextBox)
+    End Sub
+
+    Private Sub 核兵器技術ポイントTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 核兵器技術ポイントTextBox.MouseClick
+        技術ポイント入力(6, 核兵器技術ポイントTextBox)
+    End Sub
+
+    '技術番号: 磁気魚雷 0, ＶＴヒューズ 1, レーダー 2, 液化石炭 3, シュノーケル 4, ソナー 5, 核兵器 6
+    Private Sub 技術ポイント入力(技術番号 As Integer, 技術ポイントTextBox As TextBox)
 
         Dim 入力値最大値 As Integer
 
         科学技術開発メッセージTextBox.Text = ""
 
-        If (科学技術開発残りポイント > 0) OrElse (科学技術開発ポイント(0) <> 0) Then
+        If (科学技術開発残りポイント > 0) OrElse (科学技術開発ポイント(技術番号) <> 0) Then
 
-            入力値最大値 = 科学技術開発残りポイント + 科学技術開発ポイント(0)
+            入力値最大値 = 科学技術開発残りポイント + 科学技術開発ポイント(技術番号)
 
             If 入力値最大値 >= 9 Then
                 入力値最大値 = 9
             End If
 
-            入力数字 = 科学技術開発ポイント(0)
+            入力数字 = 科学技術開発ポイント(技術番号)
             Dim 入力数字一時記憶 As Integer = 入力数字
 
 
@@ -634,8 +663,8 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 If 入力数字 <> 入力数字一時記憶 Then
 
-                    磁気魚雷技術ポイントTextBox.BackColor = Color.Red
-                    磁気魚雷技術ポイントTextBox.Text = CStr(入力数字)
+                    技術ポイントTextBox.BackColor = Color.Red
+                    技術ポイントTextBox.Text = CStr(入力数字)
 
                     If 入力数字 < 入力数字一時記憶 Then
                         入力値最大値 = 入力数字一時記憶 - 入力数字 + 科学技術開発残りポイント
@@ -645,7 +674,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                     残りポイントTextBox.Text = CStr(入力値最大値)
                     科学技術開発残りポイント = CByte(入力値最大値)
-                    科学技術開発ポイント(0) = CByte(入力数字)
+                    科学技術開発ポイント(技術番号) = CByte(入力数字)
                     科学技術開発表示数値変更フラッグ = 1
 
                 End If
@@ -657,6 +686,105 @@ Partial Public Class 太平洋の嵐３エディターver002
         End If
 
 
+    End Sub
+
+
+    Private Sub 科学技術開発決定Button_Click(eventSender As Object, eventArgs As System.EventArgs) Handles 科学技術開発決定Button.Click
+
+        If 科学技術開発表示数値変更フラッグ = 1 Then
+
+            '科学技術開発データ表示で読んだアドレスへ書き戻す
+            Dim 一時変数1 As Integer = 科学技術開発基準アドレス
+            Dim 一時変数2 As Integer '日本・米国
+            Dim 一時変数3 As Integer '項目
+            For 一時変数2 = 0 To 1
+                For 一時変数3 = 0 To 6
+                    データ２バイトライト(一時変数1, 科学技術開発データ入力値(一時変数3, 一時変数2))
+                    一時変数1 = 一時変数1 + 2
+                Next 一時変数3
+            Next 一時変数2
+
+            一時変数1 = 科学技術開発ポイントアドレス
+            For 一時変数3 = 0 To 6
+                データ１バイトライト(一時変数1, 科学技術開発ポイント(一時変数3))
+                一時変数1 = 一時変数1 + 1
+            Next
+
+            データ１バイトライト(科学技術開発残りポイントアドレス, 科学技術開発設定ポイント入力値)
+
+            科学技術開発表示数値変更フラッグ = 0
+            科学技術開発ver001_Load()
+            'ロードでメッセージが消されるので、その後に表示
+            科学技術開発メッセージTextBox.Text = "データを修正しました"
+
+        Else
+            科学技術開発ver001_Load()
+        End If
+
+    End Sub
+
+    Private Sub 科学技術開発キャンセルButton_Click(eventSender As Object, eventArgs As System.EventArgs) Handles 科学技術開発キャンセルButton.Click
+
+        '技術ポイントは入力時に科学技術開発ポイントへ直接入るので、データから読み直して戻す
+        科学技術開発表示数値変更フラッグ = 0
+        科学技術開発ver001_Load()
+
+    End Sub
+
+
+    Private Sub 科学技術開発TextBox_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 日本磁気魚雷TextBox.MouseEnter, _
+        日本ＶＴヒューズTextBox.MouseEnter, _
+        日本レーダーTextBox.MouseEnter, _
+        日本液化石炭TextBox.MouseEnter, _
+        日本シュノーケルTextBox.MouseEnter, _
+        日本ソナーTextBox.MouseEnter, _
+        日本核兵器TextBox.MouseEnter, _
+        アメリカ磁気魚雷TextBox.MouseEnter, _
+        アメリカＶＴヒューズTextBox.MouseEnter, _
+        アメリカレーダーTextBox.MouseEnter, _
+        アメリカ液化石炭TextBox.MouseEnter, _
+        アメリカシュノーケルTextBox.MouseEnter, _
+        アメリカソナーTextBox.MouseEnter, _
+        アメリカ核兵器TextBox.MouseEnter, _
+        磁気魚雷技術ポイントTextBox.MouseEnter, _
+        ＶＴヒューズ技術ポイントTextBox.MouseEnter, _
+        レーダー技術ポイントTextBox.MouseEnter, _
+        液化石炭技術ポイントTextBox.MouseEnter, _
+        シュノーケル技術ポイントTextBox.MouseEnter, _
+        ソナー技術ポイントTextBox.MouseEnter, _
+        核兵器技術ポイントTextBox.MouseEnter, _
+        設定値TextBox.MouseEnter
+        Dim 対象TextBox As TextBox = CType(sender, TextBox)
+        TextBoxバックカラー1 = 対象TextBox.BackColor
+        対象TextBox.BackColor = Color.GreenYellow
+    End Sub
+    Private Sub 科学技術開発TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 日本磁気魚雷TextBox.MouseLeave, _
+        日本ＶＴヒューズTextBox.MouseLeave, _
+        日本レーダーTextBox.MouseLeave, _
+        日本液化石炭TextBox.MouseLeave, _
+        日本シュノーケルTextBox.MouseLeave, _
+        日本ソナーTextBox.MouseLeave, _
+        日本核兵器TextBox.MouseLeave, _
+        アメリカ磁気魚雷TextBox.MouseLeave, _
+        アメリカＶＴヒューズTextBox.MouseLeave, _
+        アメリカレーダーTextBox.MouseLeave, _
+        アメリカ液化石炭TextBox.MouseLeave, _
+        アメリカシュノーケルTextBox.MouseLeave, _
+        アメリカソナーTextBox.MouseLeave, _
+        アメリカ核兵器TextBox.MouseLeave, _
+        磁気魚雷技術ポイントTextBox.MouseLeave, _
+        ＶＴヒューズ技術ポイントTextBox.MouseLeave, _
+        レーダー技術ポイントTextBox.MouseLeave, _
+        液化石炭技術ポイントTextBox.MouseLeave, _
+        シュノーケル技術ポイントTextBox.MouseLeave, _
+        ソナー技術ポイントTextBox.MouseLeave, _
+        核兵器技術ポイントTextBox.MouseLeave, _
+        設定値TextBox.MouseLeave
+        Dim 対象TextBox As TextBox = CType(sender, TextBox)
+        'クリックで赤に変わっていたら、その色を残す
+        If 対象TextBox.BackColor = Color.GreenYellow Then
+            対象TextBox.BackColor = CType(TextBoxバックカラー1, Color)
+        End If
     End Sub
 
 
