@@ -96,14 +96,21 @@ Public Module 操作
     End Sub
 
     ''' <summary>
+    ''' 数値入力フォームの数字ボタンを 桁列 の順に押す。
+    ''' </summary>
+    Public Sub 押す(f As 数値入力フォームver002, 桁列 As String)
+        For Each 桁 As Char In 桁列
+            DirectCast(f.Controls.Find("数値入力Button" & 桁, True).First(), Button).PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' 数値入力フォームに数を入れて決定を押す。
     ''' </summary>
     Public Sub 数値応答(数 As Integer)
         応答予約(Of 数値入力フォームver002)(
             Sub(f)
-                For Each 桁 As Char In CStr(数)
-                    DirectCast(f.Controls.Find("数値入力Button" & 桁, True).First(), Button).PerformClick()
-                Next
+                押す(f, CStr(数))
                 f.数値入力ＯＫ_Button.PerformClick()
             End Sub)
     End Sub

@@ -38,11 +38,6 @@ Public Class 根拠地整備試験
             End Sub)
     End Sub
 
-    Private Shared Sub 押す(f As 数値入力フォームver002, 桁列 As String)
-        For Each 桁 As Char In 桁列
-            DirectCast(f.Controls.Find("数値入力Button" & 桁, True).First(), Button).PerformClick()
-        Next
-    End Sub
 
     ''' <summary>工場・資源の選択フォームで 番号 の項目を選び (負なら選ばず) 決定を押す。断られる なら MsgBox に答えてキャンセル。</summary>
     Private Sub 選択予約(Of T As Form)(番号 As Integer, Optional 断られる As Boolean = False)

@@ -141,10 +141,9 @@ Public Class 科学技術開発試験
 
     <Fact>
     Public Sub 設定値は七つのポイントの合計21より小さくできず核兵器を除く和15を超えても断られる()
-        Dim 上限 = -1, 窓 As Form = Nothing
+        Dim 上限 = -1
         応答予約(Of 数値入力フォームver002)(
             Sub(f)
-                窓 = f
                 上限 = f.ＭＡＸ入力数字
                 For Each 値 In {"20", "16"}
                     MsgBox応答(受けた文)
@@ -156,33 +155,22 @@ Public Class 科学技術開発試験
                 f.数値入力ＯＫ_Button.PerformClick()
             End Sub)
         クリック(画面.設定値TextBox)
-        窓?.Dispose()
         Assert.Equal(63, 上限)
         Assert.Equal({床の断り, 床の断り}, 受けた文)
         Assert.Equal({"21", "0"}, {画面.設定値TextBox.Text, 画面.残りポイントTextBox.Text})
         Assert.Equal(Color.Red, 画面.設定値TextBox.BackColor)
     End Sub
 
-    ' 閉じた数値入力フォームは Owner (画面) を持ったまま 画面.OwnedForms から外れるので、土台の後片付けに
-    ' 拾われない。Mono のファイナライザーでの Dispose は片付いた 画面 を描き直そうとして落ちるので、ここで捨てる。
     Private Sub 入れる(欄 As Control, 数 As Integer, Optional 上限 As List(Of Integer) = Nothing)
-        Dim 窓 As Form = Nothing
         応答予約(Of 数値入力フォームver002)(
             Sub(f)
-                窓 = f
                 上限?.Add(f.ＭＡＸ入力数字)
                 押す(f, CStr(数))
                 f.数値入力ＯＫ_Button.PerformClick()
             End Sub)
         クリック(欄)
-        窓?.Dispose()
     End Sub
 
-    Private Shared Sub 押す(f As 数値入力フォームver002, 桁列 As String)
-        For Each 桁 As Char In 桁列
-            DirectCast(f.Controls.Find("数値入力Button" & 桁, True).First(), Button).PerformClick()
-        Next
-    End Sub
 
     ''' <summary>動作で数値入力フォームが開かなければ True。開いたらキャンセルで閉じて False。</summary>
     Private Function 開かない(動作 As Action) As Boolean
@@ -194,7 +182,6 @@ Public Class 科学技術開発試験
             End Sub)
         動作()
         予約取消()
-        開いた?.Dispose()
         Return 開いた Is Nothing
     End Function
 

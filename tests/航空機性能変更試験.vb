@@ -220,7 +220,7 @@ Public Class 航空機性能変更試験
 
     ''' <summary>
     ''' 欄をクリックし、開いた数値入力フォームで 見る を呼んでから 桁列 を押して決定 (Nothing ならキャンセル)。
-    ''' 断られる なら出る MsgBox に答えてキャンセル。閉じたフォームは捨てる (残すと Mono の後始末で落ちる)。
+    ''' 断られる なら出る MsgBox に答えてキャンセル。
     ''' </summary>
     Private Sub 入れる(b As TextBox, 桁列 As String, Optional 断られる As Boolean = False, Optional 見る As Action(Of 数値入力フォームver002) = Nothing)
         Dim 開いた As Form = Nothing
@@ -237,13 +237,7 @@ Public Class 航空機性能変更試験
             End Sub)
         クリック(b)
         Assert.NotNull(開いた)
-        開いた.Dispose()
     End Sub
 
-    Private Shared Sub 押す(f As 数値入力フォームver002, 桁列 As String)
-        For Each 桁 As Char In 桁列
-            DirectCast(f.Controls.Find("数値入力Button" & 桁, True).First(), Button).PerformClick()
-        Next
-    End Sub
 
 End Class
