@@ -20,6 +20,8 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' while their lists are rebuilt and cleared, and are enabled again afterwards.
     ''' </summary>
     Private Sub 根拠地航空機整備ver001_Load()
+        航空機整備軍フィルターチェック = 0
+        航空機整備機種フィルターチェック = 0
         Call 整備ライン入力不可()
         Call 航空機整備根拠地データセット()
         航空機整備軍CheckBox.Enabled = False

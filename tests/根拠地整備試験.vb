@@ -50,19 +50,6 @@ Public Class 根拠地整備試験
             End Sub)
     End Sub
 
-    ''' <summary>動作でダイアログが開かなければ True。開いたら閉じて False。</summary>
-    Private Function 開かない(動作 As Action) As Boolean
-        Dim 開いた = False
-        応答予約(Function(f) f IsNot 画面, Sub(f)
-                                             開いた = True
-                                             f.DialogResult = DialogResult.Cancel
-                                             f.Close()
-                                         End Sub)
-        動作()
-        予約取消()
-        Return Not 開いた
-    End Function
-
     Private Function 索敵ラベル色() As Color()
         Return Enumerable.Range(0, 12).Select(Function(k) 画面.TabPage1.Controls("根拠地索敵ラインLabel" & k).BackColor).ToArray()
     End Function

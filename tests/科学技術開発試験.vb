@@ -172,18 +172,6 @@ Public Class 科学技術開発試験
     End Sub
 
 
-    ''' <summary>動作で数値入力フォームが開かなければ True。開いたらキャンセルで閉じて False。</summary>
-    Private Function 開かない(動作 As Action) As Boolean
-        Dim 開いた As Form = Nothing
-        応答予約(Of 数値入力フォームver002)(
-            Sub(f)
-                開いた = f
-                f.数値入力キャンセルButton.PerformClick()
-            End Sub)
-        動作()
-        予約取消()
-        Return 開いた Is Nothing
-    End Function
 
     Private Function 探す(名前 As String) As TextBox
         Return DirectCast(画面.Controls.Find(名前, True).Single(), TextBox)

@@ -42,6 +42,22 @@ Public MustInherit Class 試験の土台
         Return パス
     End Function
 
+    ''' <summary>
+    ''' 動作でダイアログが開かなければ True。開いたら閉じて False。
+    ''' </summary>
+    Protected Function 開かない(動作 As Action) As Boolean
+        Dim 開いた = False
+        応答予約(Function(f) f IsNot 画面,
+                 Sub(f)
+                     開いた = True
+                     f.DialogResult = DialogResult.Cancel
+                     f.Close()
+                 End Sub)
+        動作()
+        予約取消()
+        Return Not 開いた
+    End Function
+
     Protected Function 保存データ() As Byte()
         Return 画面.太平洋の嵐３SaveData
     End Function
