@@ -5,8 +5,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 #Region "航空機初期設定"
 
     ''' <summary>
-    ''' Drops pending edits and lists all 81 aircraft with both filters off. The boxes locked by
-    ''' 航空機性能変更受付拒否 are enabled again.
+    ''' Drops pending edits and lists all 81 aircraft with both filters off, with the pickers unlocked.
     ''' </summary>
     Private Sub 航空機性能変更ver001_Load()
         航空機性能変更メッセージTextBox.Text = ""
@@ -24,11 +23,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Call 航空機性能変更機種セット()
         Call 航空機名データセット(0, 0, 0)
         Call 航空機性能変更画面クリア()
-        航空機性能変更航空機名称ComboBox.Enabled = True
-        航空機性能変更機種フィルターCheckBox.Enabled = True
-        航空機性能変更軍フィルターCheckBox.Enabled = True
-        航空機性能変更機種ComboBox.Enabled = True
-        航空機性能変更軍ComboBox.Enabled = True
+        Call 航空機性能変更受付許可()
     End Sub
 
     ''' <summary>

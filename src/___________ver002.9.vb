@@ -632,11 +632,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         If 航空機性能変更表示数値変更フラッグ = 1 Then
             Call 航空機性能変更データ変更()
             Call 航空機性能変更フラッグ_クリア()
-            航空機性能変更航空機名称ComboBox.Enabled = True
-            航空機性能変更機種フィルターCheckBox.Enabled = True
-            航空機性能変更軍フィルターCheckBox.Enabled = True
-            航空機性能変更機種ComboBox.Enabled = True
-            航空機性能変更軍ComboBox.Enabled = True
+            Call 航空機性能変更受付許可()
             航空機性能変更表示数値変更フラッグ = 0
             Call 航空機性能変更画面表示()
             航空機性能変更メッセージTextBox.Text = "データを修正しました"
@@ -649,16 +645,24 @@ Partial Public Class 太平洋の嵐３エディターver002
     Private Sub 航空機性能変更キャンセルButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 航空機性能変更キャンセルButton.Click
         航空機性能変更メッセージTextBox.Text = ""
         Call 航空機性能変更フラッグ_クリア()
-        航空機性能変更航空機名称ComboBox.Enabled = True
-        航空機性能変更機種フィルターCheckBox.Enabled = True
-        航空機性能変更軍フィルターCheckBox.Enabled = True
-        航空機性能変更機種ComboBox.Enabled = True
-        航空機性能変更軍ComboBox.Enabled = True
+        Call 航空機性能変更受付許可()
         航空機性能変更表示数値変更フラッグ = 0
         ' The display reads 航空機名動的インデックス, which is only valid with an aircraft chosen.
         If 航空機性能変更航空機名称ComboBox.SelectedIndex <> -1 Then
             Call 航空機性能変更画面表示()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Unlocks what 航空機性能変更受付拒否 locked: the aircraft list, both filter check boxes and both filter
+    ''' lists. The change flag is left to the caller.
+    ''' </summary>
+    Private Sub 航空機性能変更受付許可()
+        航空機性能変更航空機名称ComboBox.Enabled = True
+        航空機性能変更機種フィルターCheckBox.Enabled = True
+        航空機性能変更軍フィルターCheckBox.Enabled = True
+        航空機性能変更機種ComboBox.Enabled = True
+        航空機性能変更軍ComboBox.Enabled = True
     End Sub
 
     ''' <summary>
