@@ -24,6 +24,7 @@ Partial Public Class 太平洋の嵐３エディターver002
     Private Sub 開くOToolStripMenuItem1_Click_1(sender As Object, e As EventArgs) Handles 開くOToolStripMenuItem1.Click
         目的ファイルオープン = 0
         ファイルサイズの差フラッグ = 0
+        ファイルサイズの差 = 0
         このデータは扱えないフラッグ = 0
         データ増加変動第1エリア = 0
         データ増加変動第2エリア = 0
@@ -201,7 +202,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             根拠地ComboBox.Enabled = True
             支配国識別フィルターCheckBox.Enabled = True
             支配国名ComboBox.Enabled = True
-            根拠地ComboBox.ResetText()
+            根拠地ComboBox.SelectedIndex = -1
             支配国名ComboBox.ResetText()
             根拠地整備画面文字クリア()
         End If
@@ -225,7 +226,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             根拠地ComboBox.Enabled = True
             支配国識別フィルターCheckBox.Enabled = True
             支配国名ComboBox.Enabled = True
-            根拠地ComboBox.ResetText()
+            根拠地ComboBox.SelectedIndex = -1
             支配国名ComboBox.ResetText()
             根拠地整備表示数値変更フラッグ = 0
         End If

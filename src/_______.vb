@@ -398,6 +398,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     航空機性能変更速度入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -425,6 +426,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     航空機性能変更鉄入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -450,6 +452,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     航空機性能変更アルミ入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -475,6 +478,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     航空機性能変更生産入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -500,6 +504,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     航空機性能変更整備入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -526,6 +531,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     航空機性能変更攻戦入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -550,6 +556,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     航空機性能変更攻爆入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -574,6 +581,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     航空機性能変更防戦入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -598,6 +606,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     航空機性能変更防爆入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -625,6 +634,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     移動爆弾入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -649,6 +659,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     移動弾数入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -673,6 +684,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     移動命中入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -699,6 +711,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     移動航続距離入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -726,6 +739,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     移動ガソリン入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -750,6 +764,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     移動高々度性能入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -773,6 +788,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     偵察爆弾入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -796,6 +812,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     偵察弾数入力値 = 入力数字
                 End If
             End If
+            FormA.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If

@@ -422,6 +422,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     飛行場入力値 = 入力数字
                 End If
             End If
+            tmp2.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -453,6 +454,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     平地入力値 = 入力数字
                 End If
             End If
+            tmp2.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -490,6 +492,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                         tmp2.泊地無限フラッグ = 0
                     End If
                 End If
+                tmp2.Dispose()
             End If
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
@@ -522,6 +525,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     防御施設入力値 = 入力数字
                 End If
             End If
+            tmp2.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If

@@ -135,6 +135,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -168,6 +169,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -201,6 +203,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -234,6 +237,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
     End Sub
 
     Private Sub 日本シュノーケルTextBox_MouseClick(eventSender As Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles 日本シュノーケルTextBox.MouseClick
@@ -266,6 +270,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -299,6 +304,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -332,6 +338,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -365,6 +372,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -398,6 +406,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -431,6 +440,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -464,6 +474,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -497,6 +508,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -530,6 +542,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -563,6 +576,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -600,6 +614,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
 
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
@@ -680,6 +695,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                 End If
 
             End If
+            数値入力フォーム.Dispose()
 
         Else
             科学技術開発メッセージTextBox.Text = "割り振る技術ポイントがありません"

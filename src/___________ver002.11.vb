@@ -450,6 +450,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                 End If
                 選択フェイズライン入力フラッグ = 0
             End If
+            NewNumberForm.Dispose()
         Else
             航空機整備メッセージTextBox.Text = "ラインが満杯で入力できません"
         End If
@@ -518,6 +519,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                 End If
                 選択フェイズライン入力フラッグ = 0
             End If
+            NewNumberForm.Dispose()
         Else
             航空機整備メッセージTextBox.Text = "ラインが満杯で入力できません"
         End If
@@ -584,6 +586,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                 End If
                 選択フェイズライン入力フラッグ = 0
             End If
+            NewNumberForm.Dispose()
         Else
             航空機整備メッセージTextBox.Text = "ラインが満杯で入力できません"
         End If
@@ -650,6 +653,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                 End If
                 選択フェイズライン入力フラッグ = 0
             End If
+            NewNumberForm.Dispose()
         Else
             航空機整備メッセージTextBox.Text = "ラインが満杯で入力できません"
         End If
@@ -716,6 +720,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                 End If
                 選択フェイズライン入力フラッグ = 0
             End If
+            NewNumberForm.Dispose()
         Else
             航空機整備メッセージTextBox.Text = "ラインが満杯で入力できません"
         End If
@@ -783,6 +788,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                 End If
                 選択フェイズライン入力フラッグ = 0
             End If
+            NewNumberForm.Dispose()
         Else
             航空機整備メッセージTextBox.Text = "ラインが満杯で入力できません"
         End If

@@ -64,6 +64,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     選択航空機ライン入力フラッグ = 0
 
                 End If
+                入力フォーム.Dispose()
 
             End If
         Else
@@ -213,6 +214,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                                 カーソルの位置_ｙ = 0
                                 選択航空機ライン入力フラッグ = 0
                             End If
+                            入力フォーム.Dispose()
 
                         Else
                             航空機整備受付拒否() '航空機でないのでメニューコマンド不可
@@ -328,6 +330,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                         カーソルの位置_ｙ = 0
                         選択航空機ライン入力フラッグ = 0
                     End If
+                    廃棄フォーム.Dispose()
 
                 Else
                     航空機整備メッセージTextBox.Text = "未稼働ラインです"
@@ -408,6 +411,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                 航空機整備バッファライン(10, カーソルの位置_ｙ) = 1
             Else
             End If
+            廃棄フォーム.Dispose()
         Else
             航空機整備メッセージTextBox.Text = "破棄する航空機はありません"
         End If

@@ -38,6 +38,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 				
 				Dim 結果 As DialogResult
 				結果 = 工場選択フォームver002Dlg.ShowDialog(Me)
+				工場選択フォームver002Dlg.Dispose()
 				' ShowDialog(Me) is modal, so this runs only after the dialog closes. Any result
 				' other than OK leaves both the box and the stored value unchanged.
 				If 結果 = Windows.Forms.DialogResult.OK Then
@@ -123,6 +124,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				' Only a real change is recorded. 受付拒否() runs before the new value is written, and
 				' the red back color marks the field as edited. Re-entering the current number
@@ -165,6 +167,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 				
 				Dim 結果 As DialogResult
 				結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+				数値入力フォームver002Dlg.Dispose()
 				If 結果 = Windows.Forms.DialogResult.OK Then
 					If 入力数字 <> 入力以前の数字工場現在 Then
 						受付拒否()
@@ -205,6 +208,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 資源選択フォームver002Dlg.ShowDialog(Me)
+			資源選択フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力文字 <> 入力以前の数字資源種類 Then
 					受付拒否()
@@ -267,6 +271,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 				
 				Dim 結果 As DialogResult
 				結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+				数値入力フォームver002Dlg.Dispose()
 				If 結果 = Windows.Forms.DialogResult.OK Then
 					If 入力数字 <> 入力以前の数字資源生産 Then
 						受付拒否()
@@ -308,6 +313,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字食料 Then
 					受付拒否()
@@ -343,6 +349,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字原油 Then
 					受付拒否()
@@ -378,6 +385,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字鉄鉱石 Then
 					受付拒否()
@@ -413,6 +421,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字ボーキサイト Then
 					受付拒否()
@@ -448,6 +457,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字石炭 Then
 					受付拒否()
@@ -483,6 +493,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字弾薬 Then
 					受付拒否()
@@ -517,6 +528,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字重油 Then
 					受付拒否()
@@ -552,6 +564,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字ガソリン Then
 					受付拒否()
@@ -587,6 +600,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字鉄 Then
 					受付拒否()
@@ -622,6 +636,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字アルミ Then
 					受付拒否()
@@ -661,6 +676,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字戦闘部隊 Then
 					受付拒否()
@@ -696,6 +712,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字設営部隊 Then
 					受付拒否()
@@ -730,6 +747,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字整備部隊 Then
 					受付拒否()
@@ -769,6 +787,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字戦闘機練度 Then
 					受付拒否()
@@ -803,6 +822,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字戦闘機練度 Then
 					受付拒否()
@@ -838,6 +858,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字戦闘機練度 Then
 					受付拒否()
@@ -873,6 +894,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字戦闘機練度 Then
 					受付拒否()
@@ -911,6 +933,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字爆撃機練度 Then
 					受付拒否()
@@ -945,6 +968,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字爆撃機練度 Then
 					受付拒否()
@@ -980,6 +1004,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			
 			Dim 結果 As DialogResult
 			結果 = 数値入力フォームver002Dlg.ShowDialog(Me)
+			数値入力フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
 				If 入力数字 <> 入力以前の数字爆撃機練度 Then
 					受付拒否()

@@ -36,6 +36,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     爆撃機練度１入力値 = 入力数字
                 End If
             End If
+            数値入力フォーム.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If

@@ -570,6 +570,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(0) = 1
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -599,6 +600,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(1) = 2
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -623,6 +625,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(2) = 3
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -647,6 +650,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(3) = 4
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -671,6 +675,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(4) = 5
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -695,6 +700,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(5) = 6
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -719,6 +725,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(6) = 7
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -743,6 +750,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(7) = 8
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -771,6 +779,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(8) = 9
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -795,6 +804,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(9) = 10
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -819,6 +829,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(10) = 11
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -843,6 +854,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(11) = 12
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -867,6 +879,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(12) = 13
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -891,6 +904,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(13) = 14
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -915,6 +929,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(14) = 15
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -939,6 +954,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(15) = 16
 
         End If
+        子フォームoss.Dispose()
     End Sub
 
     ''' <summary>
@@ -965,6 +981,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(16) = 17
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -989,6 +1006,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(17) = 18
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1013,6 +1031,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(18) = 19
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1037,6 +1056,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(19) = 20
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1061,6 +1081,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(20) = 21
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1085,6 +1106,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(21) = 22
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1109,6 +1131,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(22) = 23
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1133,6 +1156,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(23) = 24
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1160,6 +1184,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(24) = 25
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1184,6 +1209,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(25) = 26
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1208,6 +1234,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(26) = 27
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1232,6 +1259,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(27) = 28
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 
@@ -1256,6 +1284,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(28) = 29
 
         End If
+        子フォームoss.Dispose()
 
     End Sub
 

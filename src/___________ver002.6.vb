@@ -28,6 +28,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(29) = 30
         End If
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>
@@ -47,6 +48,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(30) = 31
         End If
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>
@@ -66,6 +68,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(31) = 32
         End If
+        choiceform1.Dispose()
     End Sub
 
 
@@ -87,6 +90,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(32) = 33
         End If
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>
@@ -106,6 +110,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(33) = 34
         End If
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>
@@ -125,6 +130,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(34) = 35
         End If
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>
@@ -144,6 +150,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(35) = 36
         End If
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>
@@ -163,6 +170,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(36) = 37
         End If
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>
@@ -182,6 +190,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(37) = 38
         End If
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>
@@ -201,6 +210,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(38) = 39
         End If
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>
@@ -221,6 +231,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(39) = 40
         End If
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>

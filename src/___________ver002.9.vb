@@ -42,6 +42,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     偵察命中入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -69,6 +70,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     偵察航続距離入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -98,6 +100,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     偵察ガソリン入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -125,6 +128,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     偵察高々度性能入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -152,6 +156,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備１爆弾入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -176,6 +181,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備１弾数入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -200,6 +206,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備１命中入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -227,6 +234,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備１航続距離入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -255,6 +263,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備１ガソリン入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -282,6 +291,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備１高々度性能入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -306,6 +316,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備２爆弾入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -330,6 +341,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備２弾数入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -354,6 +366,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備２命中入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -381,6 +394,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備２航続距離入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -409,6 +423,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備２ガソリン入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -436,6 +451,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     装備２高々度性能入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -460,6 +476,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     哨戒爆弾入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -484,6 +501,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     哨戒弾数入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -508,6 +526,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     哨戒命中入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -535,6 +554,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     哨戒航続距離入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -563,6 +583,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     哨戒ガソリン入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -590,6 +611,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     哨戒高々度性能入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If
@@ -618,6 +640,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     航空機性能変更必要完成度入力値 = 入力数字
                 End If
             End If
+            参照フォーム.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
         End If

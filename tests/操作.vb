@@ -8,11 +8,6 @@ Public Module 操作
     Private ReadOnly 予約タイマー As New List(Of Timer)
 
     ''' <summary>
-    ''' 答えたフォーム。閉じたダイアログは Mono では窓の OwnedForms から外れるので、ここで覚えて片付ける。
-    ''' </summary>
-    Public ReadOnly 答えたフォーム As New List(Of Form)
-
-    ''' <summary>
     ''' 条件に合うフォームが開いたら (ShowDialog や MsgBox の中で) 答えを一度だけ実行する。
     ''' </summary>
     Public Sub 応答予約(条件 As Func(Of Form, Boolean), 答え As Action(Of Form))
@@ -23,7 +18,6 @@ Public Module 操作
                     If f.Visible AndAlso 条件(f) Then
                         t.Stop()
                         予約タイマー.Remove(t)
-                        答えたフォーム.Add(f)
                         答え(f)
                         Return
                     End If

@@ -207,6 +207,20 @@ Public Class 根拠地整備試験
         Assert.Equal("", 画面.根拠地メッセージTextBox.Text)
     End Sub
 
+    <Fact>
+    Public Sub 変更のない決定とキャンセルで空けたページでは欄を押しても開かず何も書かない()
+        Dim 前 = 保存データ().ToArray()
+        For Each 空ける As Action In {Sub() 画面.決定Button.PerformClick(), Sub() クリック(画面.キャンセルButton)}
+            選ぶ("アッツ")
+            空ける()
+            Assert.Equal({-1, 0}, {画面.根拠地ComboBox.SelectedIndex, 画面.根拠地ComboBox.Text.Length})
+            Assert.True(開かない(Sub() クリック(画面.飛行場TextBox)))
+            Assert.Equal("根拠地を選んでください", 画面.根拠地メッセージTextBox.Text)
+            画面.決定Button.PerformClick()
+            Assert.Equal(前, 保存データ())
+        Next
+    End Sub
+
     ' ---- 6. 索敵ラインのラベルで描き直す ----
     <Fact>
     Public Sub 索敵ラインラベルをクリックするとデータから描き直す()

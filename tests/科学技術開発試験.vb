@@ -121,6 +121,31 @@ Public Class 科学技術開発試験
         Assert.Equal(Color.Red, 画面.日本ソナーTextBox.BackColor)
     End Sub
 
+    <Fact>
+    Public Sub 答えたダイアログは片付けられ十二回答えてごみを集めても決定が書く()
+        Dim 片付いた As New List(Of Boolean)
+        For i = 1 To 12
+            Dim 開いた As Form = Nothing, 数 = 100 + i
+            応答予約(Of 数値入力フォームver002)(
+                Sub(f)
+                    開いた = f
+                    押す(f, CStr(数))
+                    f.数値入力ＯＫ_Button.PerformClick()
+                End Sub)
+            クリック(画面.日本磁気魚雷TextBox)
+            片付いた.Add(開いた.IsDisposed)
+        Next
+        Assert.Equal(Enumerable.Repeat(True, 12), 片付いた)
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+
+        Dim 期待 = 保存データ().ToArray()
+        画面.科学技術開発決定Button.PerformClick()
+        期待(日本起点) = 112
+        Assert.Equal(期待, 保存データ())
+        Assert.Equal("データを修正しました", 画面.科学技術開発メッセージTextBox.Text)
+    End Sub
+
     ' ---- 規則: ポイントの上限 (9 と、自分の分 + 残り)、設定値の下限 (七つのポイントの合計) ----
 
     <Fact>

@@ -64,11 +64,6 @@ Public MustInherit Class 試験の土台
 
     Public Sub Dispose() Implements IDisposable.Dispose
         予約取消()
-        ' ハンドラーが作ったまま残したダイアログも、窓より先に片付ける。
-        For Each f In 答えたフォーム
-            f.Dispose()
-        Next
-        答えたフォーム.Clear()
         画面.Dispose()
         Directory.Delete(フォルダ, True)
     End Sub

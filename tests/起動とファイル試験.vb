@@ -47,6 +47,10 @@ Public Class 起動とファイル試験
         開く(セーブ作成("SAVE04.DAT", "架空の作戦"))
         Assert.Equal({"ゲームのシナリオ名が確認できません"}, 受けた文)
         Assert.False(画面.TabControl1.Enabled)
+
+        開く(端数)
+        開く(セーブ作成("SAVE05.DAT"))    ' 断られた +8 の差は次のファイルに残らない
+        Assert.Equal("989625(+0)", 画面.根拠地整備データバイト数TextBox.Text)
     End Sub
 
     <Fact>
