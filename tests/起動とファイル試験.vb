@@ -79,3 +79,27 @@ Public Class 起動とファイル試験
     End Sub
 
 End Class
+
+''' <summary>
+''' README のとおりに起動したときの窓を、生成された Main から確かめる。
+''' </summary>
+Public Class 起動試験
+
+    <Fact>
+    Public Sub 起動した窓の天候の名前と索敵ラインの札は字の一行が収まる高さを持つ()
+        Dim 札 As New List(Of String), 低い As New List(Of String)
+        応答予約(Function(f) TypeOf f Is エディター,
+                 Sub(f)
+                     For Each l In 子コントロール(Of Label)(f).Where(Function(c) c.Name Like "天候選択##_Label" OrElse c.Name = "根拠地索敵ラインLabel")
+                         札.Add(l.Name)
+                         If l.ClientSize.Height < l.Font.Height Then 低い.Add($"{l.Name}: {l.ClientSize.Height} < {l.Font.Height}")
+                     Next
+                     f.Close()
+                 End Sub)
+        GetType(Global.太平洋の嵐３エディターver002.My.MyApplication).GetMethod("Main", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).Invoke(Nothing, {New String() {}})
+        予約取消()
+        Assert.Equal(41, 札.Count)
+        Assert.Empty(低い)
+    End Sub
+
+End Class

@@ -18,6 +18,7 @@ Namespace My
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+            Global.System.Windows.Forms.Application.SetCompatibleTextRenderingDefault(True)
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
