@@ -82,10 +82,11 @@ Partial Public Class 太平洋の嵐３エディターver002
             ' .DAT
 
             If sLeft = "SAVE" AndAlso sRight = ".DAT" Then
+                Dim 前のSaveData() As Byte = 太平洋の嵐３SaveData
                 太平洋の嵐３SaveData = My.Computer.FileSystem.ReadAllBytes(オープンファイル名)
                 シナリオ名確認()
                 ' 目的ファイルオープン is set to 1 only inside シナリオ名確認. If the scenario name is not matched,
-                ' the bytes have still been loaded into 太平洋の嵐３SaveData while this flag stays 0.
+                ' the flag stays 0 and the previous bytes are put back.
                 If 目的ファイルオープン = 1 Then
                     ファーストファイルオープン = 1
                     目的ファイルのディレクトリ = System.IO.Path.GetDirectoryName(オープンファイル名)
@@ -113,6 +114,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                         Case 5
                     End Select
                 Else
+                    太平洋の嵐３SaveData = 前のSaveData
                     MsgBox("ゲームのシナリオ名が確認できません")
                 End If
             Else

@@ -109,6 +109,11 @@ Partial Public Class 太平洋の嵐３エディターver002
             n = n + 1
 
         Loop Until n > 11
+
+        myBrush3.Dispose()
+        myBrush2.Dispose()
+        myPen3.Dispose()
+        g.Dispose()
     End Sub
 
     '****************************************************************

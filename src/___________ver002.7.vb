@@ -415,8 +415,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
 #Region "科学技術開発データ及び入力値クリア Sub"
     ''' <summary>
-    ''' Zeroes elements in the two data arrays. Only index 1 of the second dimension is written. All
-    ''' other elements keep their values.
+    ''' Zeroes every element of the two data arrays: seven technology rows for Japan and America.
     ''' </summary>
     Private Sub 科学技術開発データ及び入力値クリア()
 
@@ -426,10 +425,10 @@ Partial Public Class 太平洋の嵐３エディターver002
         ' y covers the seven technology rows, indexes 0 to 6.
         For y = 0 To 6                                                  '科学技術開発
 
-            ' t1 covers indexes 0 and 1 of the input value array.
+            ' t1 covers indexes 0 and 1 of the second dimension, Japan and America.
             For t1 = 0 To 1
-                科学技術開発データ(y, 1) = 0
-                科学技術開発データ入力値(t1, 1) = 0
+                科学技術開発データ(y, t1) = 0
+                科学技術開発データ入力値(y, t1) = 0
             Next
         Next
 

@@ -495,7 +495,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             航空機性能変更機種フィルターチェック = 0
             航空機性能変更機種ComboBox.DropDownStyle = ComboBoxStyle.Simple
             航空機性能変更機種ComboBox.ResetText()
-            If 航空機性能変更軍ComboBox.SelectedIndex <> -1 Then
+            If 航空機性能変更軍ComboBox.SelectedIndex <> -1 OrElse 航空機性能変更軍フィルターチェック = 0 Then
                 If 航空機性能変更軍フィルターチェック = 1 Then
                     '機体クリア(二段目)
                     航空機性能変更航空機名称ComboBox.Items.Clear()         'イベントセーブ

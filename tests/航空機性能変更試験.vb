@@ -38,6 +38,12 @@ Public Class 航空機性能変更試験
     ' ---- 2. 軍と機種で絞り込んで選ぶ ----
     <Fact>
     Public Sub 軍と機種で絞ると一覧が狭まり選んだ機の値が出る()
+        画面.航空機性能変更機種フィルターCheckBox.Checked = True
+        画面.航空機性能変更機種ComboBox.SelectedIndex = 2
+        Assert.True(名一覧().Length < 81)
+        画面.航空機性能変更機種フィルターCheckBox.Checked = False     ' 軍を選ばずに外しても全機に戻る
+        Assert.Equal(81, 名一覧().Length)
+
         画面.航空機性能変更軍フィルターCheckBox.Checked = True
         画面.航空機性能変更機種フィルターCheckBox.Checked = True
         Assert.Empty(名一覧())
