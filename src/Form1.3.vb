@@ -17,19 +17,15 @@ Partial Public Class 太平洋の嵐３エディターver002
     Public 索敵基地名回答 As String
     Public 索敵ライン増加数回答 As Integer
     ''' <summary>
-    ''' Resets every flag and growth area before the dialog opens, so a cancelled or rejected file
-    ''' never leaves values from the previous file in place. 太平洋の嵐３SaveData itself is only replaced
-    ''' once the name check passes.
+    ''' Resets every flag before the dialog opens. 太平洋の嵐３SaveData and the growth areas are only
+    ''' replaced once the name check passes, so a rejected file leaves the previous file's data and
+    ''' addresses in place.
     ''' </summary>
     Private Sub 開くOToolStripMenuItem1_Click_1(sender As Object, e As EventArgs) Handles 開くOToolStripMenuItem1.Click
         目的ファイルオープン = 0
         ファイルサイズの差フラッグ = 0
         ファイルサイズの差 = 0
         このデータは扱えないフラッグ = 0
-        データ増加変動第1エリア = 0
-        データ増加変動第2エリア = 0
-        データ増加変動第3エリア = 0
-        データ増加変動第4エリア = 0
         Dim openFileDialog = New OpenFileDialog()
         If ファーストファイルオープン = 0 Then
             openFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
@@ -97,6 +93,10 @@ Partial Public Class 太平洋の嵐３エディターver002
                     ファイル名TextBox.Text = sBefore
                     シナリオ名Box.Text = シナリオ名
                     TabControl1.Enabled = True
+                    データ増加変動第1エリア = 0
+                    データ増加変動第2エリア = 0
+                    データ増加変動第3エリア = 0
+                    データ増加変動第4エリア = 0
                     各アドレスの設定()
                     航空機名_Load()
                     ' Only the tab that is currently selected is filled here. Case 5 does nothing.

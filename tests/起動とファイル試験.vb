@@ -52,9 +52,17 @@ Public Class 起動とファイル試験
         開く(セーブ作成("SAVE05.DAT"))    ' 断られた +8 の差は次のファイルに残らない
         Assert.Equal("989625(+0)", 画面.根拠地整備データバイト数TextBox.Text)
 
+        Dim 増えた = セーブ作成("SAVE06.DAT")            ' 日本軍艦隊 0 に索敵ライン 1 本、その 16 バイトは艦隊の後ろに入る
+        Dim d = File.ReadAllBytes(増えた).ToList()
+        d(897136 + 132) = 0
+        d.InsertRange(897136 + 256, New Byte(15) {})
+        File.WriteAllBytes(増えた, d.ToArray())
+        開く(増えた)
         Dim 開いたデータ = 保存データ()
-        開く(セーブ作成("SAVE06.DAT", "架空の作戦"))    ' 名前で断られたファイルは開いていたデータに替わらない
+        開く(セーブ作成("SAVE07.DAT", "架空の作戦"))    ' 名前で断られたファイルは開いていたデータと増加分に替わらない
         Assert.Same(開いたデータ, 保存データ())
+        画面.TabControl1.SelectedIndex = 2
+        Assert.Equal("DFE9E", 画面.科学技術日本アドレスTextBox.Text)
     End Sub
 
     <Fact>
