@@ -24,7 +24,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択53_Label.Text = 入力文字
             天候選択53_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(29) = 30
         End If
@@ -44,7 +44,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択63_Label.Text = 入力文字
             天候選択63_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(30) = 31
         End If
@@ -64,7 +64,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択73_Label.Text = 入力文字
             天候選択73_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(31) = 32
         End If
@@ -86,7 +86,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択04_Label.Text = 入力文字
             天候選択04_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(32) = 33
         End If
@@ -106,7 +106,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択14_Label.Text = 入力文字
             天候選択14_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(33) = 34
         End If
@@ -126,7 +126,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択24_Label.Text = 入力文字
             天候選択24_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(34) = 35
         End If
@@ -146,7 +146,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択34_Label.Text = 入力文字
             天候選択34_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(35) = 36
         End If
@@ -166,7 +166,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択44_Label.Text = 入力文字
             天候選択44_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(36) = 37
         End If
@@ -186,7 +186,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択54_Label.Text = 入力文字
             天候選択54_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(37) = 38
         End If
@@ -206,7 +206,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択64_Label.Text = 入力文字
             天候選択64_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(38) = 39
         End If
@@ -227,7 +227,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候選択74_Label.Text = 入力文字
             天候選択74_Label.BackColor = Color.Red
             '-------------------------------------------------------------------------
-            '部隊編集表示数値フラッグセット
+            '天候選択表示数値フラッグセット
             天候選択表示数値変更フラッグ = 1
             天候文字変更フラッグ格納庫(39) = 40
         End If
@@ -240,13 +240,10 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' is written only by 天候データ変更.
     ''' </summary>
     Private Sub 天候作動スイッチCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 天候作動スイッチCheckBox.CheckedChanged
-        Dim tennkou_change_data As Byte
         If 天候作動スイッチCheckBox.Checked = True Then
             天候作動スイッチ = 1
-            tennkou_change_data = 1
         Else
             天候作動スイッチ = 0
-            tennkou_change_data = 0
         End If
 
         ' The box is compared with the initial state, not with the previous click, so checking and
@@ -268,10 +265,8 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' image with weather shown and the one with weather hidden.
     ''' </summary>
     Private Sub 天候表示スイッチCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 天候表示スイッチCheckBox.CheckedChanged
-        Dim tennkou_change_data As Byte
         If 天候表示スイッチCheckBox.Checked = True Then
             天候表示スイッチ = 1
-            tennkou_change_data = 1
             ' A 太平洋マップ value of 0 picks the 天候 image, and any other value picks the 西海岸マップ image.
             ' The unchecked branch follows the same rule.
             If 太平洋マップ = 0 Then
@@ -280,7 +275,6 @@ Partial Public Class 太平洋の嵐３エディターver002
             End If
         Else
             天候表示スイッチ = 0
-            tennkou_change_data = 0
             If 太平洋マップ = 0 Then
                 PictureBox1.BackgroundImage = My.Resources.天候0_65per
             Else : PictureBox1.BackgroundImage = My.Resources.天候_西海岸マップ_0_65per
@@ -345,22 +339,21 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' It reads the cell values from the label texts, not from any separate store.
     ''' </summary>
     Private Sub 天候データ変更()
-        Dim tennnkou_level As Integer
+        Dim tennkou_level As Integer
         Dim tennkou_level_address As Integer
         Dim tennkou_map_x As Int32
         Dim tennkou_map_y As Int32
         Dim tennkou_moji_index As Integer
         Dim tennkou_change_data As Byte
-        Dim tennkou_two_byte_indexData As Integer
-        Dim qqq As Integer
+        Dim tennkou_switch_address As Integer
+        Dim スロット番号 As Integer
 
         ' Each slot holds 0 for an unchanged cell or slot+1 for a changed one. A cell is written
         ' once per pass however often it was edited, because a repeat click stores the same code.
-        For qqq = 0 To 39
-            If 天候文字変更フラッグ格納庫(qqq) <> 0 Then
-                ' Codes set by the click handlers run from 1 to 40, within Byte range. Any other
-                ' nonzero value matches no Case and writes nothing.
-                Select Case CByte(天候文字変更フラッグ格納庫(qqq))
+        For スロット番号 = 0 To 39
+            If 天候文字変更フラッグ格納庫(スロット番号) <> 0 Then
+                ' Codes set by the click handlers run from 1 to 40, within Byte range.
+                Select Case CByte(天候文字変更フラッグ格納庫(スロット番号))
                     ' Code k reads the label for column (k-1) Mod 8 and row (k-1) \ 8. For
                     ' example, code 30 gives x=5 and y=3, which is label 天候選択53. The cases below
                     ' follow the same pattern.
@@ -371,282 +364,282 @@ Partial Public Class 太平洋の嵐３エディターver002
                         ' The level is looked up by weather index and row only, and the column
                         ' does not enter it. Cells in the same row with the same weather therefore
                         ' get the same stored value.
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 2
                         tennkou_moji_index = 天候データインデックス計算(天候選択10_Label.Text)
                         tennkou_map_x = 1
                         tennkou_map_y = 0
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 3
                         tennkou_moji_index = 天候データインデックス計算(天候選択20_Label.Text)
                         tennkou_map_x = 2
                         tennkou_map_y = 0
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 4
                         tennkou_moji_index = 天候データインデックス計算(天候選択30_Label.Text)
                         tennkou_map_x = 3
                         tennkou_map_y = 0
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 5
                         tennkou_moji_index = 天候データインデックス計算(天候選択40_Label.Text)
                         tennkou_map_x = 4
                         tennkou_map_y = 0
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 6
                         tennkou_moji_index = 天候データインデックス計算(天候選択50_Label.Text)
                         tennkou_map_x = 5
                         tennkou_map_y = 0
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 7
                         tennkou_moji_index = 天候データインデックス計算(天候選択60_Label.Text)
                         tennkou_map_x = 6
                         tennkou_map_y = 0
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 8
                         tennkou_moji_index = 天候データインデックス計算(天候選択70_Label.Text)
                         tennkou_map_x = 7
                         tennkou_map_y = 0
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 9
                         tennkou_moji_index = 天候データインデックス計算(天候選択01_Label.Text)
                         tennkou_map_x = 0
                         tennkou_map_y = 1
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 10
                         tennkou_moji_index = 天候データインデックス計算(天候選択11_Label.Text)
                         tennkou_map_x = 1
                         tennkou_map_y = 1
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 11
                         tennkou_moji_index = 天候データインデックス計算(天候選択21_Label.Text)
                         tennkou_map_x = 2
                         tennkou_map_y = 1
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 12
                         tennkou_moji_index = 天候データインデックス計算(天候選択31_Label.Text)
                         tennkou_map_x = 3
                         tennkou_map_y = 1
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 13
                         tennkou_moji_index = 天候データインデックス計算(天候選択41_Label.Text)
                         tennkou_map_x = 4
                         tennkou_map_y = 1
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 14
                         tennkou_moji_index = 天候データインデックス計算(天候選択51_Label.Text)
                         tennkou_map_x = 5
                         tennkou_map_y = 1
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 15
                         tennkou_moji_index = 天候データインデックス計算(天候選択61_Label.Text)
                         tennkou_map_x = 6
                         tennkou_map_y = 1
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 16
                         tennkou_moji_index = 天候データインデックス計算(天候選択71_Label.Text)
                         tennkou_map_x = 7
                         tennkou_map_y = 1
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 17
                         tennkou_moji_index = 天候データインデックス計算(天候選択02_Label.Text)
                         tennkou_map_x = 0
                         tennkou_map_y = 2
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 18
                         tennkou_moji_index = 天候データインデックス計算(天候選択12_Label.Text)
                         tennkou_map_x = 1
                         tennkou_map_y = 2
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 19
                         tennkou_moji_index = 天候データインデックス計算(天候選択22_Label.Text)
                         tennkou_map_x = 2
                         tennkou_map_y = 2
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 20
                         tennkou_moji_index = 天候データインデックス計算(天候選択32_Label.Text)
                         tennkou_map_x = 3
                         tennkou_map_y = 2
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 21
                         tennkou_moji_index = 天候データインデックス計算(天候選択42_Label.Text)
                         tennkou_map_x = 4
                         tennkou_map_y = 2
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 22
                         tennkou_moji_index = 天候データインデックス計算(天候選択52_Label.Text)
                         tennkou_map_x = 5
                         tennkou_map_y = 2
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 23
                         tennkou_moji_index = 天候データインデックス計算(天候選択62_Label.Text)
                         tennkou_map_x = 6
                         tennkou_map_y = 2
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 24
                         tennkou_moji_index = 天候データインデックス計算(天候選択72_Label.Text)
                         tennkou_map_x = 7
                         tennkou_map_y = 2
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 25
                         tennkou_moji_index = 天候データインデックス計算(天候選択03_Label.Text)
                         tennkou_map_x = 0
                         tennkou_map_y = 3
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 26
                         tennkou_moji_index = 天候データインデックス計算(天候選択13_Label.Text)
                         tennkou_map_x = 1
                         tennkou_map_y = 3
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 27
                         tennkou_moji_index = 天候データインデックス計算(天候選択23_Label.Text)
                         tennkou_map_x = 2
                         tennkou_map_y = 3
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 28
                         tennkou_moji_index = 天候データインデックス計算(天候選択33_Label.Text)
                         tennkou_map_x = 3
                         tennkou_map_y = 3
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 29
                         tennkou_moji_index = 天候データインデックス計算(天候選択43_Label.Text)
                         tennkou_map_x = 4
                         tennkou_map_y = 3
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 30
                         tennkou_moji_index = 天候データインデックス計算(天候選択53_Label.Text)
                         tennkou_map_x = 5
                         tennkou_map_y = 3
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 31
                         tennkou_moji_index = 天候データインデックス計算(天候選択63_Label.Text)
                         tennkou_map_x = 6
                         tennkou_map_y = 3
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 32
                         tennkou_moji_index = 天候データインデックス計算(天候選択73_Label.Text)
                         tennkou_map_x = 7
                         tennkou_map_y = 3
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 33
                         tennkou_moji_index = 天候データインデックス計算(天候選択04_Label.Text)
                         tennkou_map_x = 0
                         tennkou_map_y = 4
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 34
                         tennkou_moji_index = 天候データインデックス計算(天候選択14_Label.Text)
                         tennkou_map_x = 1
                         tennkou_map_y = 4
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 35
                         tennkou_moji_index = 天候データインデックス計算(天候選択24_Label.Text)
                         tennkou_map_x = 2
                         tennkou_map_y = 4
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 36
                         tennkou_moji_index = 天候データインデックス計算(天候選択34_Label.Text)
                         tennkou_map_x = 3
                         tennkou_map_y = 4
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 37
                         tennkou_moji_index = 天候データインデックス計算(天候選択44_Label.Text)
                         tennkou_map_x = 4
                         tennkou_map_y = 4
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 38
                         tennkou_moji_index = 天候データインデックス計算(天候選択54_Label.Text)
                         tennkou_map_x = 5
                         tennkou_map_y = 4
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 39
                         tennkou_moji_index = 天候データインデックス計算(天候選択64_Label.Text)
                         tennkou_map_x = 6
                         tennkou_map_y = 4
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
                     Case 40
                         tennkou_moji_index = 天候データインデックス計算(天候選択74_Label.Text)
                         tennkou_map_x = 7
                         tennkou_map_y = 4
-                        tennnkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
+                        tennkou_level = 天候レベル(tennkou_moji_index, tennkou_map_y)
                         tennkou_level_address = 天候データアドレス計算(tennkou_map_x, tennkou_map_y)
-                        天候データ書き込み(tennkou_level_address, tennnkou_level)
+                        天候データ書き込み(tennkou_level_address, tennkou_level)
 
                 End Select
             End If
@@ -665,10 +658,10 @@ Partial Public Class 太平洋の嵐３エディターver002
         ' The switch address is its fixed original address plus the four area shifts, while the
         ' cell grid uses 天候アドレス alone. For example, an original address of 100 with shifts 4, 0, 0
         ' and 0 writes to 104.
-        tennkou_two_byte_indexData = 天候作動スイッチオリジナルアドレス + データ増加変動第1エリア + データ増加変動第2エリア + データ増加変動第3エリア + データ増加変動第4エリア
+        tennkou_switch_address = 天候作動スイッチオリジナルアドレス + データ増加変動第1エリア + データ増加変動第2エリア + データ増加変動第3エリア + データ増加変動第4エリア
         ' Shows the target address in hex, so 104 shows as 68.
-        ToolStripStatusLabel1.Text = "天候作動　:" + Hex(tennkou_two_byte_indexData)
-        太平洋の嵐３SaveData(tennkou_two_byte_indexData) = tennkou_change_data
+        ToolStripStatusLabel1.Text = "天候作動　:" + Hex(tennkou_switch_address)
+        太平洋の嵐３SaveData(tennkou_switch_address) = tennkou_change_data
         '-------------------------------------------------------------------------
         '天候表示スイッチ
         If 天候表示スイッチ = 0 Then
@@ -678,9 +671,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         End If
         ' The display switch uses the same address rule as the activation switch, starting from
         ' its own original address.
-        tennkou_two_byte_indexData = 天候表示スイッチオリジナルアドレス + データ増加変動第1エリア + データ増加変動第2エリア + データ増加変動第3エリア + データ増加変動第4エリア
-        ToolStripStatusLabel2.Text = "天候表示　:" + Hex(tennkou_two_byte_indexData)
-        太平洋の嵐３SaveData(tennkou_two_byte_indexData) = tennkou_change_data
+        tennkou_switch_address = 天候表示スイッチオリジナルアドレス + データ増加変動第1エリア + データ増加変動第2エリア + データ増加変動第3エリア + データ増加変動第4エリア
+        ToolStripStatusLabel2.Text = "天候表示　:" + Hex(tennkou_switch_address)
+        太平洋の嵐３SaveData(tennkou_switch_address) = tennkou_change_data
     End Sub
 
 

@@ -12,17 +12,17 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候アドレス = 天候データオリジナルアドレス + データ増加変動第1エリア + データ増加変動第2エリア + データ増加変動第3エリア + データ増加変動第4エリア
         天候選択アドレスTextBox.Text = Hex(天候アドレス)
 
-        ' シフト_01 walks the save data two bytes per cell. In each block the read must come first,
+        ' 読み込みアドレス walks the save data two bytes per cell. In each block the read must come first,
         ' because the Left, Text and 天候データNN lines after it take their values from the shared 入力文字
         ' and 天候データ.
-        Dim シフト_01 As Integer
+        Dim 読み込みアドレス As Integer
 
         '**00**
-        シフト_01 = 天候アドレス
+        読み込みアドレス = 天候アドレス
 
         ' Left is computed from the same 入力文字 that becomes Text on the next line, so the position
         ' always fits the name shown.
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択00_Label.Left = 天候文字位置修正(0, 入力文字)
         天候選択00_Label.Text = 入力文字
@@ -30,9 +30,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ00 = 天候データ
 
         '**10**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択10_Label.Left = 天候文字位置修正(1, 入力文字)
         天候選択10_Label.Text = 入力文字
@@ -40,9 +40,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ10 = 天候データ
 
         '**20**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択20_Label.Left = 天候文字位置修正(2, 入力文字)
         天候選択20_Label.Text = 入力文字
@@ -50,9 +50,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ20 = 天候データ
 
         '**30**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択30_Label.Left = 天候文字位置修正(3, 入力文字)
         天候選択30_Label.Text = 入力文字
@@ -60,9 +60,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ30 = 天候データ
 
         '**40**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択40_Label.Left = 天候文字位置修正(4, 入力文字)
         天候選択40_Label.Text = 入力文字
@@ -70,9 +70,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ40 = 天候データ
 
         '**50**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択50_Label.Left = 天候文字位置修正(5, 入力文字)
         天候選択50_Label.Text = 入力文字
@@ -80,9 +80,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ50 = 天候データ
 
         '**60**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択60_Label.Left = 天候文字位置修正(6, 入力文字)
         天候選択60_Label.Text = 入力文字
@@ -90,9 +90,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ60 = 天候データ
 
         '**70**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択70_Label.Left = 天候文字位置修正(7, 入力文字)
         天候選択70_Label.Text = 入力文字
@@ -100,12 +100,12 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ70 = 天候データ
 
         '**80**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
         ' The ninth value starts row 1. The column index goes back to 0 while the address keeps
         ' rising by 2, so row r, column c sits at 天候アドレス + (r * 8 + c) * 2. For example, 天候選択31 is
         ' at +22.
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択01_Label.Left = 天候文字位置修正(0, 入力文字)
         天候選択01_Label.Text = 入力文字
@@ -113,9 +113,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ01 = 天候データ
 
         '**90**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択11_Label.Left = 天候文字位置修正(1, 入力文字)
         天候選択11_Label.Text = 入力文字
@@ -123,9 +123,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ11 = 天候データ
 
         '**a0**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択21_Label.Left = 天候文字位置修正(2, 入力文字)
         天候選択21_Label.Text = 入力文字
@@ -133,9 +133,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ21 = 天候データ
 
         '**b0**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択31_Label.Left = 天候文字位置修正(3, 入力文字)
         天候選択31_Label.Text = 入力文字
@@ -143,9 +143,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ31 = 天候データ
 
         '**c0**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択41_Label.Left = 天候文字位置修正(4, 入力文字)
         天候選択41_Label.Text = 入力文字
@@ -153,9 +153,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ41 = 天候データ
 
         '**d0**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択51_Label.Left = 天候文字位置修正(5, 入力文字)
         天候選択51_Label.Text = 入力文字
@@ -163,9 +163,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ51 = 天候データ
 
         '**e0**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択61_Label.Left = 天候文字位置修正(6, 入力文字)
         天候選択61_Label.Text = 入力文字
@@ -173,9 +173,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ61 = 天候データ
 
         '**f0**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択71_Label.Left = 天候文字位置修正(7, 入力文字)
         天候選択71_Label.Text = 入力文字
@@ -183,10 +183,10 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ71 = 天候データ
 
         '**00**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
         ' Row 2 starts here at offset 32 (16 cells * 2).
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択02_Label.Left = 天候文字位置修正(0, 入力文字)
         天候選択02_Label.Text = 入力文字
@@ -194,9 +194,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ02 = 天候データ
 
         '**10**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択12_Label.Left = 天候文字位置修正(1, 入力文字)
         天候選択12_Label.Text = 入力文字
@@ -204,9 +204,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ12 = 天候データ
 
         '**20**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択22_Label.Left = 天候文字位置修正(2, 入力文字)
         天候選択22_Label.Text = 入力文字
@@ -214,9 +214,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ22 = 天候データ
 
         '**30**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択32_Label.Left = 天候文字位置修正(3, 入力文字)
         天候選択32_Label.Text = 入力文字
@@ -224,9 +224,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ32 = 天候データ
 
         '**40**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択42_Label.Left = 天候文字位置修正(4, 入力文字)
         天候選択42_Label.Text = 入力文字
@@ -234,9 +234,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ42 = 天候データ
 
         '**50**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択52_Label.Left = 天候文字位置修正(5, 入力文字)
         天候選択52_Label.Text = 入力文字
@@ -244,9 +244,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ52 = 天候データ
 
         '**60**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択62_Label.Left = 天候文字位置修正(6, 入力文字)
         天候選択62_Label.Text = 入力文字
@@ -254,9 +254,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ62 = 天候データ
 
         '**70**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択72_Label.Left = 天候文字位置修正(7, 入力文字)
         天候選択72_Label.Text = 入力文字
@@ -264,10 +264,10 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ72 = 天候データ
 
         '**00**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
         ' Row 3 starts here at offset 48.
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択03_Label.Left = 天候文字位置修正(0, 入力文字)
         天候選択03_Label.Text = 入力文字
@@ -275,9 +275,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ03 = 天候データ
 
         '**10**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択13_Label.Left = 天候文字位置修正(1, 入力文字)
         天候選択13_Label.Text = 入力文字
@@ -285,9 +285,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ13 = 天候データ
 
         '**20**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択23_Label.Left = 天候文字位置修正(2, 入力文字)
         天候選択23_Label.Text = 入力文字
@@ -295,9 +295,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ23 = 天候データ
 
         '**30**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択33_Label.Left = 天候文字位置修正(3, 入力文字)
         天候選択33_Label.Text = 入力文字
@@ -305,9 +305,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ33 = 天候データ
 
         '**40**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択43_Label.Left = 天候文字位置修正(4, 入力文字)
         天候選択43_Label.Text = 入力文字
@@ -315,9 +315,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ43 = 天候データ
 
         '**50**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択53_Label.Left = 天候文字位置修正(5, 入力文字)
         天候選択53_Label.Text = 入力文字
@@ -325,9 +325,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ53 = 天候データ
 
         '**60**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択63_Label.Left = 天候文字位置修正(6, 入力文字)
         天候選択63_Label.Text = 入力文字
@@ -335,9 +335,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ63 = 天候データ
 
         '**70**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択73_Label.Left = 天候文字位置修正(7, 入力文字)
         天候選択73_Label.Text = 入力文字
@@ -345,10 +345,10 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ73 = 天候データ
 
         '**00**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
         ' Row 4 starts here at offset 64. The last cell, 天候選択74, is read from offset 78 and 79.
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択04_Label.Left = 天候文字位置修正(0, 入力文字)
         天候選択04_Label.Text = 入力文字
@@ -356,9 +356,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ04 = 天候データ
 
         '**10**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択14_Label.Left = 天候文字位置修正(1, 入力文字)
         天候選択14_Label.Text = 入力文字
@@ -366,9 +366,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ14 = 天候データ
 
         '**20**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択24_Label.Left = 天候文字位置修正(2, 入力文字)
         天候選択24_Label.Text = 入力文字
@@ -376,9 +376,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ24 = 天候データ
 
         '**30**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択34_Label.Left = 天候文字位置修正(3, 入力文字)
         天候選択34_Label.Text = 入力文字
@@ -386,9 +386,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ34 = 天候データ
 
         '**40**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択44_Label.Left = 天候文字位置修正(4, 入力文字)
         天候選択44_Label.Text = 入力文字
@@ -396,9 +396,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ44 = 天候データ
 
         '**50**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択54_Label.Left = 天候文字位置修正(5, 入力文字)
         天候選択54_Label.Text = 入力文字
@@ -406,9 +406,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ54 = 天候データ
 
         '**60**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択64_Label.Left = 天候文字位置修正(6, 入力文字)
         天候選択64_Label.Text = 入力文字
@@ -416,9 +416,9 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ64 = 天候データ
 
         '**70**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
-        Call 天候文字リード(シフト_01)
+        Call 天候文字リード(読み込みアドレス)
 
         天候選択74_Label.Left = 天候文字位置修正(7, 入力文字)
         天候選択74_Label.Text = 入力文字
@@ -426,24 +426,24 @@ Partial Public Class 太平洋の嵐３エディターver002
         天候データ74 = 天候データ
 
         '**80**
-        シフト_01 += 2
+        読み込みアドレス += 2
 
 
     End Sub
 
     ''' <summary>
-    ''' Returns the Left for a weather name in column x座標, where 0 to 7 index 天候Ｘ座標格納庫. Only the
+    ''' Returns the Left for a weather name in column 列番号, where 0 to 7 index 天候Ｘ座標格納庫. Only the
     ''' name's length is used: 4 characters move it 8 pixels left, 2 leave it unchanged, and 1 moves
     ''' it 8 pixels right. With a stored x of 100, スコール goes to 92, 晴天 to 100 and 雨 to 108.
     ''' </summary>
-    Private Function 天候文字位置修正(ByVal x座標 As Integer, ByVal 文字_data As String) As Integer
+    Private Function 天候文字位置修正(ByVal 列番号 As Integer, ByVal 文字_data As String) As Integer
 
         Dim ピクセル As Integer '1画素
-        Dim x座標Ch As Integer
+        Dim x座標 As Integer
         Dim 桁数 As Integer
 
 
-        x座標Ch = 天候Ｘ座標格納庫(x座標)
+        x座標 = 天候Ｘ座標格納庫(列番号)
 
         '2ならば合計で、2文字分
         '4ならば合計で、4文字分
@@ -455,15 +455,15 @@ Partial Public Class 太平洋の嵐３エディターver002
 
             Case 4
                 ピクセル = 8
-                天候文字位置修正 = x座標Ch - ピクセル
+                天候文字位置修正 = x座標 - ピクセル
 
             Case 2
                 ピクセル = 0
-                天候文字位置修正 = x座標Ch
+                天候文字位置修正 = x座標
 
             Case 1
                 ピクセル = 8
-                天候文字位置修正 = x座標Ch + ピクセル
+                天候文字位置修正 = x座標 + ピクセル
 
         End Select
 
@@ -487,7 +487,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         下のバイト = 太平洋の嵐３SaveData(tennkou_index)
         '上位アドレス格納
         上のバイト = 太平洋の嵐３SaveData(tennkou_index + 1)
-        '2バイトのうち下位のアドレスの内容を１６進数にして足した数だけずらす
+        '上位バイトを256倍して下位バイトを足す
         tennkou16bit = 上のバイト * &H100 + 下のバイト
 
         天候データ = tennkou16bit
@@ -549,17 +549,17 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' </summary>
     Private Sub 天候選択00_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択00_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択00_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択00_Label.Text
 
         ' Left is recomputed before Text because the new name can have a different length. The
         ' column index passed here must match the label's column digit.
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択00_Label.Left = 天候文字位置修正(0, 入力文字)
             天候選択00_Label.Text = 入力文字
@@ -570,7 +570,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(0) = 1
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
@@ -581,15 +581,15 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' </summary>
     Private Sub 天候選択10_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択10_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択10_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択10_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択10_Label.Left = 天候文字位置修正(1, 入力文字)
             天候選択10_Label.Text = 入力文字
@@ -600,21 +600,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(1) = 2
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択20_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択20_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択20_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択20_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択20_Label.Left = 天候文字位置修正(2, 入力文字)
             天候選択20_Label.Text = 入力文字
@@ -625,21 +625,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(2) = 3
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択30_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択30_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択30_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択30_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択30_Label.Left = 天候文字位置修正(3, 入力文字)
             天候選択30_Label.Text = 入力文字
@@ -650,21 +650,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(3) = 4
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択40_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択40_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択40_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択40_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択40_Label.Left = 天候文字位置修正(4, 入力文字)
             天候選択40_Label.Text = 入力文字
@@ -675,21 +675,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(4) = 5
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択50_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択50_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択50_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択50_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択50_Label.Left = 天候文字位置修正(5, 入力文字)
             天候選択50_Label.Text = 入力文字
@@ -700,21 +700,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(5) = 6
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択60_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択60_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択60_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択60_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択60_Label.Left = 天候文字位置修正(6, 入力文字)
             天候選択60_Label.Text = 入力文字
@@ -725,21 +725,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(6) = 7
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択70_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択70_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択70_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択70_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択70_Label.Left = 天候文字位置修正(7, 入力文字)
             天候選択70_Label.Text = 入力文字
@@ -750,7 +750,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(7) = 8
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
@@ -760,15 +760,15 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' </summary>
     Private Sub 天候選択01_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択01_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択01_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択01_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択01_Label.Left = 天候文字位置修正(0, 入力文字)
             天候選択01_Label.Text = 入力文字
@@ -779,21 +779,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(8) = 9
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択11_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択11_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択11_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択11_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択11_Label.Left = 天候文字位置修正(1, 入力文字)
             天候選択11_Label.Text = 入力文字
@@ -804,21 +804,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(9) = 10
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択21_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択21_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択21_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択21_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択21_Label.Left = 天候文字位置修正(2, 入力文字)
             天候選択21_Label.Text = 入力文字
@@ -829,21 +829,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(10) = 11
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択31_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択31_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択31_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択31_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択31_Label.Left = 天候文字位置修正(3, 入力文字)
             天候選択31_Label.Text = 入力文字
@@ -854,21 +854,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(11) = 12
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択41_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択41_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択41_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択41_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択41_Label.Left = 天候文字位置修正(4, 入力文字)
             天候選択41_Label.Text = 入力文字
@@ -879,21 +879,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(12) = 13
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択51_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択51_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択51_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択51_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択51_Label.Left = 天候文字位置修正(5, 入力文字)
             天候選択51_Label.Text = 入力文字
@@ -904,21 +904,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(13) = 14
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択61_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択61_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択61_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択61_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択61_Label.Left = 天候文字位置修正(6, 入力文字)
             天候選択61_Label.Text = 入力文字
@@ -929,21 +929,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(14) = 15
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択71_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択71_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択71_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択71_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択71_Label.Left = 天候文字位置修正(7, 入力文字)
             天候選択71_Label.Text = 入力文字
@@ -954,7 +954,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(15) = 16
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
     End Sub
 
     ''' <summary>
@@ -962,15 +962,15 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' </summary>
     Private Sub 天候選択02_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択02_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択02_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択02_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択02_Label.Left = 天候文字位置修正(0, 入力文字)
             天候選択02_Label.Text = 入力文字
@@ -981,21 +981,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(16) = 17
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択12_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択12_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択12_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択12_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択12_Label.Left = 天候文字位置修正(1, 入力文字)
             天候選択12_Label.Text = 入力文字
@@ -1006,21 +1006,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(17) = 18
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択22_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択22_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択22_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択22_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択22_Label.Left = 天候文字位置修正(2, 入力文字)
             天候選択22_Label.Text = 入力文字
@@ -1031,21 +1031,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(18) = 19
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択32_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択32_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択32_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択32_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択32_Label.Left = 天候文字位置修正(3, 入力文字)
             天候選択32_Label.Text = 入力文字
@@ -1056,21 +1056,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(19) = 20
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択42_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択42_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択42_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択42_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択42_Label.Left = 天候文字位置修正(4, 入力文字)
             天候選択42_Label.Text = 入力文字
@@ -1081,21 +1081,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(20) = 21
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択52_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択52_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択52_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択52_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択52_Label.Left = 天候文字位置修正(5, 入力文字)
             天候選択52_Label.Text = 入力文字
@@ -1106,21 +1106,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(21) = 22
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択62_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択62_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択62_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択62_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択62_Label.Left = 天候文字位置修正(6, 入力文字)
             天候選択62_Label.Text = 入力文字
@@ -1131,21 +1131,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(22) = 23
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択72_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択72_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択72_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択72_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択72_Label.Left = 天候文字位置修正(7, 入力文字)
             天候選択72_Label.Text = 入力文字
@@ -1156,7 +1156,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(23) = 24
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
@@ -1165,15 +1165,15 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' </summary>
     Private Sub 天候選択03_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択03_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択03_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択03_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択03_Label.Left = 天候文字位置修正(0, 入力文字)
             天候選択03_Label.Text = 入力文字
@@ -1184,21 +1184,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(24) = 25
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択13_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択13_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択13_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択13_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択13_Label.Left = 天候文字位置修正(1, 入力文字)
             天候選択13_Label.Text = 入力文字
@@ -1209,21 +1209,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(25) = 26
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択23_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択23_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択23_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択23_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択23_Label.Left = 天候文字位置修正(2, 入力文字)
             天候選択23_Label.Text = 入力文字
@@ -1234,21 +1234,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(26) = 27
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択33_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択33_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択33_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択33_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択33_Label.Left = 天候文字位置修正(3, 入力文字)
             天候選択33_Label.Text = 入力文字
@@ -1259,21 +1259,21 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(27) = 28
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
     Private Sub 天候選択43_Label_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 天候選択43_Label.Click
 
-        Dim 子フォームoss As New 天候選択フォームver002
+        Dim choiceform1 As New 天候選択フォームver002
 
-        子フォームoss.Opener = Me
+        choiceform1.Opener = Me
 
         'フォーム起動、値のセット
-        子フォームoss.FormNumber = 1
-        子フォームoss.入力以前の文字 = 天候選択43_Label.Text
+        choiceform1.FormNumber = 1
+        choiceform1.入力以前の文字 = 天候選択43_Label.Text
 
-        If (子フォームoss.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+        If (choiceform1.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             天候選択43_Label.Left = 天候文字位置修正(4, 入力文字)
             天候選択43_Label.Text = 入力文字
@@ -1284,7 +1284,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             天候文字変更フラッグ格納庫(28) = 29
 
         End If
-        子フォームoss.Dispose()
+        choiceform1.Dispose()
 
     End Sub
 
