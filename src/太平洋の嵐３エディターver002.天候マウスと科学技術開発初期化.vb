@@ -298,7 +298,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 #Region "科学技術開発ver001 Load"
     ''' <summary>
     ''' Resets the science and technology panel. Flags are cleared first, then box text, then box
-    ''' colors. The data is zeroed before 科学技術開発データ表示 so the redraw reads the reset values. The
+    ''' colors. The arrays are zeroed, then 科学技術開発データ表示 reads them again from the save data. The
     ''' message box is cleared last, so it is empty once Load returns, whatever the redraw wrote
     ''' there.
     ''' </summary>
@@ -306,8 +306,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
         Dim r As Integer
 
-        ' Clears the seven back color change flags so no point box keeps a changed color state
-        ' from before the reset.
+        ' Clears the seven back color change flags.
         For r = 0 To 6
             科学技術開発ポイントバックカラー変更フラッグ(r) = 0
         Next
@@ -322,7 +321,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
         Call 科学技術開発データ及び入力値クリア()
 
-        ' Redraws the panel from the arrays that were just reset.
+        ' Reads the arrays again from the save data and redraws the panel.
         Call 科学技術開発データ表示()
 
         科学技術開発メッセージTextBox.Text = ""

@@ -13,16 +13,16 @@ Partial Public Class 太平洋の嵐３エディターver002
 
         科学技術米国アドレスTextBox.Text = Hex(科学技術開発基準アドレス + 14)
 
-        Dim 一時変数1 As Integer = 科学技術開発基準アドレス  'リードライトアドレス
-        Dim 一時変数2 As Integer '日本・米国
-        Dim 一時変数3 As Integer '項目
-        For 一時変数2 = 0 To 1
-            For 一時変数3 = 0 To 6
-                科学技術開発データ(一時変数3, 一時変数2) = 数値２バイトリード(一時変数1)
-                一時変数1 = 一時変数1 + 2
+        Dim リードライトアドレス As Integer = 科学技術開発基準アドレス  'リードライトアドレス
+        Dim 国番号 As Integer '日本・米国
+        Dim 技術番号 As Integer '項目
+        For 国番号 = 0 To 1
+            For 技術番号 = 0 To 6
+                科学技術開発データ(技術番号, 国番号) = 数値２バイトリード(リードライトアドレス)
+                リードライトアドレス = リードライトアドレス + 2
 
-            Next 一時変数3
-        Next 一時変数2
+            Next 技術番号
+        Next 国番号
 
         'テキストボックスに書き込み
         日本磁気魚雷TextBox.Text = CStr(科学技術開発データ(0, 0))
@@ -65,7 +65,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
         科学技術開発残りポイントアドレス = 科学技術開発残りポイントオリジナルアドレス + データ増加変動第1エリア + データ増加変動第2エリア + データ増加変動第3エリア + データ増加変動第4エリア
 
-        Dim 設定値 As Byte = CByte(太平洋の嵐３SaveData(科学技術開発残りポイントアドレス))
+        Dim 設定値 As Byte = 太平洋の嵐３SaveData(科学技術開発残りポイントアドレス)
 
         設定値TextBox.Text = CStr(設定値)
         科学技術開発設定ポイント合計値 = 設定値
@@ -77,10 +77,10 @@ Partial Public Class 太平洋の嵐３エディターver002
 
         科学技術設定値アドレスTextBox.Text = Hex(科学技術開発残りポイントアドレス)
 
-        一時変数1 = 科学技術開発ポイントアドレス
-        For 一時変数3 = 0 To 6
-            科学技術開発ポイント(一時変数3) = CByte(太平洋の嵐３SaveData(一時変数1))
-            一時変数1 = 一時変数1 + 1
+        リードライトアドレス = 科学技術開発ポイントアドレス
+        For 技術番号 = 0 To 6
+            科学技術開発ポイント(技術番号) = 太平洋の嵐３SaveData(リードライトアドレス)
+            リードライトアドレス = リードライトアドレス + 1
         Next
 
         磁気魚雷技術ポイントTextBox.Text = CStr(科学技術開発ポイント(0))
@@ -93,10 +93,10 @@ Partial Public Class 太平洋の嵐３エディターver002
 
         Dim 残りポイント As Byte
 
-        残りポイント = CByte(設定値 - (科学技術開発ポイント(0) + 科学技術開発ポイント(1) + 科学技術開発ポイント(2) + 科学技術開発ポイント(3) + 科学技術開発ポイント(4) + 科学技術開発ポイント(5) + 科学技術開発ポイント(6)))
+        残りポイント = 設定値 - (科学技術開発ポイント(0) + 科学技術開発ポイント(1) + 科学技術開発ポイント(2) + 科学技術開発ポイント(3) + 科学技術開発ポイント(4) + 科学技術開発ポイント(5) + 科学技術開発ポイント(6))
 
         残りポイントTextBox.Text = CStr(残りポイント)
-        科学技術開発残りポイント = CByte(残りポイント)
+        科学技術開発残りポイント = 残りポイント
 
     End Sub
 
@@ -126,7 +126,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 日本磁気魚雷TextBox.BackColor = Color.Red
                 日本磁気魚雷TextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(0, 0) = CInt(入力数字)
+                科学技術開発データ入力値(0, 0) = 入力数字
                 技術差磁気魚雷TextBox.Text = CStr(科学技術開発データ入力値(0, 0) - 科学技術開発データ入力値(0, 1))
                 技術差磁気魚雷TextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -160,7 +160,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 日本ＶＴヒューズTextBox.BackColor = Color.Red
                 日本ＶＴヒューズTextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(1, 0) = CInt(入力数字)
+                科学技術開発データ入力値(1, 0) = 入力数字
                 技術差ＶＴヒューズTextBox.Text = CStr(科学技術開発データ入力値(1, 0) - 科学技術開発データ入力値(1, 1))
                 技術差ＶＴヒューズTextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -194,7 +194,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 日本レーダーTextBox.BackColor = Color.Red
                 日本レーダーTextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(2, 0) = CInt(入力数字)
+                科学技術開発データ入力値(2, 0) = 入力数字
                 技術差レーダーTextBox.Text = CStr(科学技術開発データ入力値(2, 0) - 科学技術開発データ入力値(2, 1))
                 技術差レーダーTextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -228,7 +228,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 日本液化石炭TextBox.BackColor = Color.Red
                 日本液化石炭TextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(3, 0) = CInt(入力数字)
+                科学技術開発データ入力値(3, 0) = 入力数字
                 技術差液化石炭TextBox.Text = CStr(科学技術開発データ入力値(3, 0) - 科学技術開発データ入力値(3, 1))
                 技術差液化石炭TextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -261,7 +261,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 日本シュノーケルTextBox.BackColor = Color.Red
                 日本シュノーケルTextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(4, 0) = CInt(入力数字)
+                科学技術開発データ入力値(4, 0) = 入力数字
                 技術差シュノーケルTextBox.Text = CStr(科学技術開発データ入力値(4, 0) - 科学技術開発データ入力値(4, 1))
                 技術差シュノーケルTextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -295,7 +295,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 日本ソナーTextBox.BackColor = Color.Red
                 日本ソナーTextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(5, 0) = CInt(入力数字)
+                科学技術開発データ入力値(5, 0) = 入力数字
                 技術差ソナーTextBox.Text = CStr(科学技術開発データ入力値(5, 0) - 科学技術開発データ入力値(5, 1))
                 技術差ソナーTextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -329,7 +329,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 日本核兵器TextBox.BackColor = Color.Red
                 日本核兵器TextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(6, 0) = CInt(入力数字)
+                科学技術開発データ入力値(6, 0) = 入力数字
                 技術差核兵器TextBox.Text = CStr(科学技術開発データ入力値(6, 0) - 科学技術開発データ入力値(6, 1))
                 技術差核兵器TextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -363,7 +363,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 アメリカ磁気魚雷TextBox.BackColor = Color.Red
                 アメリカ磁気魚雷TextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(0, 1) = CInt(入力数字)
+                科学技術開発データ入力値(0, 1) = 入力数字
                 技術差磁気魚雷TextBox.Text = CStr(科学技術開発データ入力値(0, 0) - 科学技術開発データ入力値(0, 1))
                 技術差磁気魚雷TextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -397,7 +397,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 アメリカＶＴヒューズTextBox.BackColor = Color.Red
                 アメリカＶＴヒューズTextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(1, 1) = CInt(入力数字)
+                科学技術開発データ入力値(1, 1) = 入力数字
                 技術差ＶＴヒューズTextBox.Text = CStr(科学技術開発データ入力値(1, 0) - 科学技術開発データ入力値(1, 1))
                 技術差ＶＴヒューズTextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -431,7 +431,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 アメリカレーダーTextBox.BackColor = Color.Red
                 アメリカレーダーTextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(2, 1) = CInt(入力数字)
+                科学技術開発データ入力値(2, 1) = 入力数字
                 技術差レーダーTextBox.Text = CStr(科学技術開発データ入力値(2, 0) - 科学技術開発データ入力値(2, 1))
                 技術差レーダーTextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -465,7 +465,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 アメリカ液化石炭TextBox.BackColor = Color.Red
                 アメリカ液化石炭TextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(3, 1) = CInt(入力数字)
+                科学技術開発データ入力値(3, 1) = 入力数字
                 技術差液化石炭TextBox.Text = CStr(科学技術開発データ入力値(3, 0) - 科学技術開発データ入力値(3, 1))
                 技術差液化石炭TextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -499,7 +499,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 アメリカシュノーケルTextBox.BackColor = Color.Red
                 アメリカシュノーケルTextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(4, 1) = CInt(入力数字)
+                科学技術開発データ入力値(4, 1) = 入力数字
                 技術差シュノーケルTextBox.Text = CStr(科学技術開発データ入力値(4, 0) - 科学技術開発データ入力値(4, 1))
                 技術差シュノーケルTextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -533,7 +533,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 アメリカソナーTextBox.BackColor = Color.Red
                 アメリカソナーTextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(5, 1) = CInt(入力数字)
+                科学技術開発データ入力値(5, 1) = 入力数字
                 技術差ソナーTextBox.Text = CStr(科学技術開発データ入力値(5, 0) - 科学技術開発データ入力値(5, 1))
                 技術差ソナーTextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -567,7 +567,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                 アメリカ核兵器TextBox.BackColor = Color.Red
                 アメリカ核兵器TextBox.Text = CStr(入力数字)
-                科学技術開発データ入力値(6, 1) = CInt(入力数字)
+                科学技術開発データ入力値(6, 1) = 入力数字
                 技術差核兵器TextBox.Text = CStr(科学技術開発データ入力値(6, 0) - 科学技術開発データ入力値(6, 1))
                 技術差核兵器TextBox.BackColor = Color.Red
                 科学技術開発表示数値変更フラッグ = 1
@@ -606,7 +606,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                 科学技術開発設定ポイント入力値 = CByte(入力数字)
 
                 '残りポイントテキストボックス書き込み
-                入力数字一時記憶 = CInt((入力数字 - (科学技術開発ポイント(0) + 科学技術開発ポイント(1) + 科学技術開発ポイント(2) + 科学技術開発ポイント(3) + 科学技術開発ポイント(4) + 科学技術開発ポイント(5) + 科学技術開発ポイント(6))))
+                入力数字一時記憶 = 入力数字 - (科学技術開発ポイント(0) + 科学技術開発ポイント(1) + 科学技術開発ポイント(2) + 科学技術開発ポイント(3) + 科学技術開発ポイント(4) + 科学技術開発ポイント(5) + 科学技術開発ポイント(6))
                 残りポイントTextBox.Text = CStr(入力数字一時記憶)
                 科学技術開発残りポイント = CByte(入力数字一時記憶)
                 科学技術開発表示数値変更フラッグ = 1
@@ -710,20 +710,20 @@ Partial Public Class 太平洋の嵐３エディターver002
         If 科学技術開発表示数値変更フラッグ = 1 Then
 
             '科学技術開発データ表示で読んだアドレスへ書き戻す
-            Dim 一時変数1 As Integer = 科学技術開発基準アドレス
-            Dim 一時変数2 As Integer '日本・米国
-            Dim 一時変数3 As Integer '項目
-            For 一時変数2 = 0 To 1
-                For 一時変数3 = 0 To 6
-                    データ２バイトライト(一時変数1, 科学技術開発データ入力値(一時変数3, 一時変数2))
-                    一時変数1 = 一時変数1 + 2
-                Next 一時変数3
-            Next 一時変数2
+            Dim リードライトアドレス As Integer = 科学技術開発基準アドレス
+            Dim 国番号 As Integer '日本・米国
+            Dim 技術番号 As Integer '項目
+            For 国番号 = 0 To 1
+                For 技術番号 = 0 To 6
+                    データ２バイトライト(リードライトアドレス, 科学技術開発データ入力値(技術番号, 国番号))
+                    リードライトアドレス = リードライトアドレス + 2
+                Next 技術番号
+            Next 国番号
 
-            一時変数1 = 科学技術開発ポイントアドレス
-            For 一時変数3 = 0 To 6
-                データ１バイトライト(一時変数1, 科学技術開発ポイント(一時変数3))
-                一時変数1 = 一時変数1 + 1
+            リードライトアドレス = 科学技術開発ポイントアドレス
+            For 技術番号 = 0 To 6
+                データ１バイトライト(リードライトアドレス, 科学技術開発ポイント(技術番号))
+                リードライトアドレス = リードライトアドレス + 1
             Next
 
             データ１バイトライト(科学技術開発残りポイントアドレス, 科学技術開発設定ポイント入力値)
