@@ -377,9 +377,9 @@ Partial Public Class 太平洋の嵐３エディターver002
 
     Public 選択フェイズBoxラインカラーbox(6 - 1) As Integer
 
-    Public カーソルの位置_ｘ As Integer = 0 ' カーソルがCSW.GRID.SelectionOutline(0)から移動するときに、Ｘの座標を更新する。
+    Public カーソルの位置_ｘ As Integer = 0 ' カーソルが航空機整備のTextBoxから移動するときに、Ｘの座標を更新する。
 
-    Public カーソルの位置_ｙ As Integer = 0 ' カーソルがCSW.GRID.SelectionOutline(0)から移動するときに、Ｙの座標を更新する。
+    Public カーソルの位置_ｙ As Integer = 0 ' カーソルが航空機整備のTextBoxから移動するときに、Ｙの座標を更新する。
 
     Public 選択航空機ライン入力フラッグ As Integer = 0
 

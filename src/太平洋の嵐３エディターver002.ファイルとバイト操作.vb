@@ -46,11 +46,11 @@ Partial Public Class 太平洋の嵐３エディターver002
                     このデータは扱えないフラッグ = 2
                 Else
                     ファイルサイズの差 = オープンファイルサイズ - オリジナルファイルサイズ
-                    Dim nQuotient As Integer
+                    Dim nRemainder As Integer
                     ' Example: an extra 48 bytes gives 48 Mod 16 = 0 and the file is accepted; an
                     ' extra 40 bytes gives 8 and it is refused with flag 3.
-                    nQuotient = ファイルサイズの差 Mod 16
-                    If nQuotient <> 0 Then
+                    nRemainder = ファイルサイズの差 Mod 16
+                    If nRemainder <> 0 Then
                         このデータは扱えないフラッグ = 3
                     End If
                 End If
@@ -159,12 +159,10 @@ Partial Public Class 太平洋の嵐３エディターver002
             セーブファイル名 = saveFileDialog.FileName
             ' A non-zero length counts as True here.
             If Len(セーブファイル名) Then
-                Dim sBefore As String, sLeft As String, sRight As String
+                Dim sBefore As String, sRight As String
 
                 sBefore = Microsoft.VisualBasic.Right(セーブファイル名, 10)
                 'AAAAAAAA.DAT
-                sLeft = Microsoft.VisualBasic.Left(sBefore, 4)
-                ' AAAA
                 sRight = Microsoft.VisualBasic.Right(sBefore, 4)
                 ' .DAT
                 If sRight = ".DAT" Then
@@ -236,10 +234,10 @@ Partial Public Class 太平洋の嵐３エディターver002
     Private Sub シナリオ名確認()
         ' The name is read from byte offset 20 as up to 12 characters. 12 is the length of the
         ' longest name in the list, ボックスフォーメーション. A double-byte name can take up to 24 bytes.
-        Dim sナリオ名文字数 As Integer, sナリオ名の位置 As Integer
-        sナリオ名文字数 = 12
-        sナリオ名の位置 = 20
-        シナリオ名 = 文字列作成(sナリオ名の位置, sナリオ名文字数)
+        Dim シナリオ名文字数 As Integer, シナリオ名の位置 As Integer
+        シナリオ名文字数 = 12
+        シナリオ名の位置 = 20
+        シナリオ名 = 文字列作成(シナリオ名の位置, シナリオ名文字数)
         If シナリオ名.Length Then
             ' グランドキャンペーン
             ' バーチャルキャンペーン
@@ -308,14 +306,12 @@ Partial Public Class 太平洋の嵐３エディターver002
                (SJISコード１ >= 224 And SJISコード１ <= 239) Then
                 SJISコード２ = 太平洋の嵐３SaveData(xx + 1)
                 xx += 2
-                SJISコード = SJISコード１ * 256 + SJISコード２
             Else
                 If SJISコード１ = 0 Then
                     Exit For
                 End If
                 SJISコード２ = SJISコード１
                 SJISコード１ = 0
-                SJISコード = SJISコード１ * 256 + SJISコード２
                 xx += 1
             End If
             SJISコード = SJISコード１ * 256 + SJISコード２
@@ -404,26 +400,26 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' </summary>
     Private Sub バイト分解(バイト数 As Integer, データ As Integer)
         'データはほぼ全て１バイト以下の量になるはずだから、マイナス値は考慮してない
-        Dim data32, mod65536data32, div65536data32, div256data32, mod16data As UInt32
+        Dim data32, mod65536data32, div65536data32, div256data32, mod256data As UInt32
         data32 = データ
         If バイト数 > 0 Then
             mod65536data32 = data32 Mod 65536
             div65536data32 = data32 - mod65536data32
-            mod16data = mod65536data32 Mod 256
-            バイト４ = mod16data
-            div256data32 = mod65536data32 - mod16data
+            mod256data = mod65536data32 Mod 256
+            バイト４ = mod256data
+            div256data32 = mod65536data32 - mod256data
             div256data32 = div256data32 / 256
             バイト３ = div256data32
             div65536data32 = div65536data32 / 65536
-            mod16data = div65536data32 Mod 256
-            バイト２ = mod16data
-            mod65536data32 = div65536data32 - mod16data
+            mod256data = div65536data32 Mod 256
+            バイト２ = mod256data
+            mod65536data32 = div65536data32 - mod256data
             div256data32 = mod65536data32 / 256
             バイト１ = div256data32
         Else
-            mod16data = data32 Mod 256
-            バイト２ = mod16data
-            div256data32 = data32 - mod16data
+            mod256data = data32 Mod 256
+            バイト２ = mod256data
+            div256data32 = data32 - mod256data
             div256data32 = div256data32 / 256
             バイト１ = div256data32
         End If
@@ -755,8 +751,7 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' <param name="sign">値０なら基地名をindex+15から8文字、索敵ラインをindex+360から読み、値１なら基地名をindex+57から10文字、索敵ラインをindex+132から読む。</param>
     ''' <remarks></remarks>
     Public Sub 索敵ライン数(index As Integer, sign As Integer)
-        Dim ltemの数 As Integer, shikon As Byte, findAdd As Integer
-        ltemの数 = 0
+        Dim shikon As Byte, findAdd As Integer
         索敵ライン増加数回答 = 0
         索敵基地名回答 = ""
         If sign = 0 Then

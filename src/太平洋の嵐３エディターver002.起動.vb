@@ -61,9 +61,6 @@ Partial Public Class 太平洋の嵐３エディターver002
         ' If the index is already 0, this assignment raises no SelectedIndexChanged event, so
         ' 根拠地整備初期化 is not run by this line at startup.
         TabControl1.SelectedIndex = 0
-        'コントロール
-        Dim コントロール順 As New Control
-
         フォームバックカラー = BackColor
         ' The map is loaded only once, here at startup. Switching tabs does not reload it.
         Call マップ_Load()
