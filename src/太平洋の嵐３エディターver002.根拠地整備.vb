@@ -208,10 +208,10 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim unit As Byte
         Dim x As Integer
 
-        Dim unit_incriment As Integer
+        Dim unit_increment As Integer
         Dim cnt As Integer
 
-        unit_incriment = 90
+        unit_increment = 90
         cnt = 81
 
         '航空機名インデックス初期設定
@@ -224,7 +224,7 @@ Partial Public Class 太平洋の嵐３エディターver002
             unit = 太平洋の嵐３SaveData(m)
             航空機名インデックス(1, x) = unit
             航空機名インデックス(2, x) = x
-            m = m + unit_incriment
+            m = m + unit_increment
 
         Next
     End Sub
@@ -469,7 +469,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim TXT As Integer
         Dim end_cnt As Integer
         Dim cnt2 As Integer
-        Dim afr As Integer
+        Dim 根拠地アドレス As Integer
 
         支配国名セレクト_インデックス = 0
         cnt2 = 0
@@ -477,7 +477,7 @@ Partial Public Class 太平洋の嵐３エディターver002
         根拠地ComboBox.ResetText()
         根拠地ComboBox.Items.Clear()
 
-        afr = 根拠地起点インデックス
+        根拠地アドレス = 根拠地起点インデックス
 
         If 支配国フィルターチェック = 1 Then
 
@@ -490,7 +490,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                     For TXT = 0 To end_cnt - 1
 
-                        支配国名セレクト = 太平洋の嵐３SaveData(afr + 1) * 10 + 支配国名セレクト_インデックス
+                        支配国名セレクト = 太平洋の嵐３SaveData(根拠地アドレス + 1) * 10 + 支配国名セレクト_インデックス
 
                         Select Case 支配国名セレクト
                             Case 0
@@ -537,7 +537,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                                 cnt2 = cnt2 + 1
                         End Select
 
-                        afr = 根拠地名太平洋マップインデックス(3, TXT)
+                        根拠地アドレス = 根拠地名太平洋マップインデックス(3, TXT)
 
                     Next
 
@@ -548,7 +548,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 
                     For TXT = 0 To end_cnt - 1
 
-                        支配国名セレクト = 太平洋の嵐３SaveData(afr + 1) * 10 + 支配国名セレクト_インデックス
+                        支配国名セレクト = 太平洋の嵐３SaveData(根拠地アドレス + 1) * 10 + 支配国名セレクト_インデックス
 
                         Select Case 支配国名セレクト
                             Case 0
@@ -595,7 +595,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                                 cnt2 = cnt2 + 1
                         End Select
 
-                        afr = 根拠地名西海岸マップインデックス(3, TXT)
+                        根拠地アドレス = 根拠地名西海岸マップインデックス(3, TXT)
                     Next
 
                 End If
@@ -619,7 +619,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     根拠地バッファ(2, TXT) = 根拠地名太平洋マップインデックス(2, TXT)
                     根拠地バッファ(3, TXT) = 根拠地名太平洋マップインデックス(3, TXT)
                     cnt2 = cnt2 + 1
-                    afr = 根拠地名太平洋マップインデックス(3, TXT)
+                    根拠地アドレス = 根拠地名太平洋マップインデックス(3, TXT)
                 Next
 
             Else
@@ -635,7 +635,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     根拠地バッファ(2, TXT) = 根拠地名西海岸マップインデックス(2, TXT)
                     根拠地バッファ(3, TXT) = 根拠地名西海岸マップインデックス(3, TXT)
                     cnt2 = cnt2 + 1
-                    afr = 根拠地名西海岸マップインデックス(3, TXT)
+                    根拠地アドレス = 根拠地名西海岸マップインデックス(3, TXT)
 
                 Next
 

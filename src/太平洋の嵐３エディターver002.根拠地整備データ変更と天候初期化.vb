@@ -285,18 +285,18 @@ Partial Public Class 太平洋の嵐３エディターver002
         太平洋の嵐３SaveData(変更終了アドレス) = 変更データ格納庫
     End Sub
     Private Sub 設営部隊データ変更()
-        Dim 變更終了アドレス As Integer
+        Dim 変更終了アドレス As Integer
         Dim 変更データ格納庫 As Byte
-        變更終了アドレス = 根拠地インデックス + 44
+        変更終了アドレス = 根拠地インデックス + 44
         変更データ格納庫 = 設営部隊入力値
-        太平洋の嵐３SaveData(變更終了アドレス) = 変更データ格納庫
+        太平洋の嵐３SaveData(変更終了アドレス) = 変更データ格納庫
     End Sub
     Private Sub 整備部隊データ変更()
-        Dim 變更終了アドレス As Integer
+        Dim 変更終了アドレス As Integer
         Dim 変更データ格納庫 As Byte
-        變更終了アドレス = 根拠地インデックス + 45
+        変更終了アドレス = 根拠地インデックス + 45
         変更データ格納庫 = 整備部隊入力値
-        太平洋の嵐３SaveData(變更終了アドレス) = 変更データ格納庫
+        太平洋の嵐３SaveData(変更終了アドレス) = 変更データ格納庫
     End Sub
     ''' <summary>
     ''' Supplies sit in consecutive four-byte slots from offset 294 (原油) through 333 (end of ガソリン).

@@ -23,9 +23,9 @@ Partial Public Class 太平洋の嵐３エディターver002
 				
 				' This is the type text before the dialog; the comparison after OK is made against
 				' it.
-				Dim 入力以前の数字工場種類 As String
+				Dim 入力以前の工場種類 As String
 				
-				入力以前の数字工場種類 = 工場種類入力値ストリング
+				入力以前の工場種類 = 工場種類入力値ストリング
 				
 				Dim 工場選択フォームver002Dlg As New 工場選択フォームver002()
 				
@@ -45,7 +45,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 					' The chosen text is compared with the string saved before the dialog opened.
 					' Picking the same type changes nothing: the box keeps its color and 受付拒否() is
 					' not called.
-					If 入力文字 <> 入力以前の数字工場種類 Then
+					If 入力文字 <> 入力以前の工場種類 Then
 						受付拒否()
 						工場種類TextBox.BackColor = Color.Red
 						工場種類TextBox.Text = 入力文字
@@ -195,9 +195,9 @@ Partial Public Class 太平洋の嵐３エディターver002
 		
 		If 根拠地ComboBox.SelectedIndex <> -1 Then
 			
-			Dim 入力以前の数字資源種類 As String
+			Dim 入力以前の資源種類 As String
 			
-			入力以前の数字資源種類 = 資源種類入力値ストリング
+			入力以前の資源種類 = 資源種類入力値ストリング
 			
 			Dim 資源選択フォームver002Dlg As New 資源選択フォームver002()
 			
@@ -210,7 +210,7 @@ Partial Public Class 太平洋の嵐３エディターver002
 			結果 = 資源選択フォームver002Dlg.ShowDialog(Me)
 			資源選択フォームver002Dlg.Dispose()
 			If 結果 = Windows.Forms.DialogResult.OK Then
-				If 入力文字 <> 入力以前の数字資源種類 Then
+				If 入力文字 <> 入力以前の資源種類 Then
 					受付拒否()
 					資源種類TextBox.BackColor = Color.Red
 					資源種類TextBox.Text = 入力文字

@@ -393,7 +393,7 @@ Partial Public Class 太平洋の嵐３エディターver002
     End Sub
 
     Private Sub 飛行場TextBox_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 飛行場TextBox.MouseClick
-        Dim tmp2 As 数値入力フォームver002
+        Dim 数値入力フォーム As 数値入力フォームver002
         Dim tmp As Integer
 
         根拠地メッセージTextBox.Text = ""
@@ -406,15 +406,15 @@ Partial Public Class 太平洋の嵐３エディターver002
             '　　プロパティの処理
             '**************************************************
             tmp = 飛行場入力値
-            tmp2 = New 数値入力フォームver002
-            tmp2.Opener = Me
+            数値入力フォーム = New 数値入力フォームver002
+            数値入力フォーム.Opener = Me
             FormNumber = 0
-            tmp2.FormNumber = FormNumber
-            tmp2.ＭＡＸ入力数字 = 65535
-            tmp2.入力以前の数値 = 飛行場入力値
-            tmp2.泊地無限フラッグ = 0
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 65535
+            数値入力フォーム.入力以前の数値 = 飛行場入力値
+            数値入力フォーム.泊地無限フラッグ = 0
 
-            If tmp2.ShowDialog(Me) = DialogResult.OK Then
+            If 数値入力フォーム.ShowDialog(Me) = DialogResult.OK Then
                 If Not 入力数字 = tmp Then
                     受付拒否()
                     飛行場TextBox.BackColor = Color.Red
@@ -422,14 +422,14 @@ Partial Public Class 太平洋の嵐３エディターver002
                     飛行場入力値 = 入力数字
                 End If
             End If
-            tmp2.Dispose()
+            数値入力フォーム.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
     End Sub
     Private Sub 平地TextBox_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 平地TextBox.MouseClick
         Dim tmp As Integer
-        Dim tmp2 As 数値入力フォームver002
+        Dim 数値入力フォーム As 数値入力フォームver002
 
         根拠地メッセージTextBox.Text = ""
         '**************************************************
@@ -438,15 +438,15 @@ Partial Public Class 太平洋の嵐３エディターver002
         If 根拠地ComboBox.SelectedIndex <> -1 Then
 
             tmp = 平地入力値
-            tmp2 = New 数値入力フォームver002
-            tmp2.Opener = Me
+            数値入力フォーム = New 数値入力フォームver002
+            数値入力フォーム.Opener = Me
             FormNumber = 0
-            tmp2.FormNumber = FormNumber
-            tmp2.ＭＡＸ入力数字 = 65535
-            tmp2.入力以前の数値 = 平地入力値
-            tmp2.泊地無限フラッグ = 0
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 65535
+            数値入力フォーム.入力以前の数値 = 平地入力値
+            数値入力フォーム.泊地無限フラッグ = 0
 
-            If tmp2.ShowDialog(Me) = DialogResult.OK Then
+            If 数値入力フォーム.ShowDialog(Me) = DialogResult.OK Then
                 If Not 入力数字 = tmp Then
                     受付拒否()
                     平地TextBox.BackColor = Color.Red
@@ -454,14 +454,14 @@ Partial Public Class 太平洋の嵐３エディターver002
                     平地入力値 = 入力数字
                 End If
             End If
-            tmp2.Dispose()
+            数値入力フォーム.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
     End Sub
     Private Sub 泊地TextBox_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 泊地TextBox.MouseClick
         Dim tmp As Integer
-        Dim tmp2 As 数値入力フォームver002
+        Dim 数値入力フォーム As 数値入力フォームver002
 
         根拠地メッセージTextBox.Text = ""
         '**************************************************
@@ -471,15 +471,15 @@ Partial Public Class 太平洋の嵐３エディターver002
 
             If 根拠地バッファ(1, 根拠地セレクト_インデックス) = 0 Then
                 tmp = 泊地入力値
-                tmp2 = New 数値入力フォームver002
-                tmp2.Opener = Me
+                数値入力フォーム = New 数値入力フォームver002
+                数値入力フォーム.Opener = Me
                 FormNumber = 0
-                tmp2.FormNumber = FormNumber
-                tmp2.ＭＡＸ入力数字 = 65535
-                tmp2.入力以前の数値 = 泊地入力値
-                tmp2.泊地無限フラッグ = 255
+                数値入力フォーム.FormNumber = FormNumber
+                数値入力フォーム.ＭＡＸ入力数字 = 65535
+                数値入力フォーム.入力以前の数値 = 泊地入力値
+                数値入力フォーム.泊地無限フラッグ = 255
 
-                If tmp2.ShowDialog(Me) = DialogResult.OK Then
+                If 数値入力フォーム.ShowDialog(Me) = DialogResult.OK Then
                     If Not 入力数字 = tmp Then
                         受付拒否()
                         泊地TextBox.BackColor = Color.Red
@@ -489,10 +489,10 @@ Partial Public Class 太平洋の嵐３エディターver002
                             泊地TextBox.Text = 入力数字
                         End If
                         泊地入力値 = 入力数字
-                        tmp2.泊地無限フラッグ = 0
+                        数値入力フォーム.泊地無限フラッグ = 0
                     End If
                 End If
-                tmp2.Dispose()
+                数値入力フォーム.Dispose()
             End If
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
@@ -500,7 +500,7 @@ Partial Public Class 太平洋の嵐３エディターver002
     End Sub
     Private Sub 防御施設TextBox_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 防御施設TextBox.MouseClick
         Dim tmp As Integer
-        Dim tmp2 As 数値入力フォームver002
+        Dim 数値入力フォーム As 数値入力フォームver002
 
         根拠地メッセージTextBox.Text = ""
         '**************************************************
@@ -509,15 +509,15 @@ Partial Public Class 太平洋の嵐３エディターver002
         If 根拠地ComboBox.SelectedIndex <> -1 Then
 
             tmp = 防御施設入力値
-            tmp2 = New 数値入力フォームver002
-            tmp2.Opener = Me
+            数値入力フォーム = New 数値入力フォームver002
+            数値入力フォーム.Opener = Me
             FormNumber = 0
-            tmp2.FormNumber = FormNumber
-            tmp2.ＭＡＸ入力数字 = 255
-            tmp2.入力以前の数値 = 防御施設入力値
-            tmp2.泊地無限フラッグ = 0
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 255
+            数値入力フォーム.入力以前の数値 = 防御施設入力値
+            数値入力フォーム.泊地無限フラッグ = 0
 
-            If tmp2.ShowDialog(Me) = DialogResult.OK Then
+            If 数値入力フォーム.ShowDialog(Me) = DialogResult.OK Then
                 If Not 入力数字 = tmp Then
                     受付拒否()
                     防御施設TextBox.BackColor = Color.Red
@@ -525,7 +525,7 @@ Partial Public Class 太平洋の嵐３エディターver002
                     防御施設入力値 = 入力数字
                 End If
             End If
-            tmp2.Dispose()
+            数値入力フォーム.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If

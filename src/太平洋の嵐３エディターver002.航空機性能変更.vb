@@ -390,15 +390,15 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' </summary>
     Private Sub 航空機機種別比較調査(ByVal x_index As Integer, ByVal 調査数 As Integer, ByVal 比較 As Integer, ByVal index_1 As Integer)
         Dim loop_i As Integer
-        Dim loop_j As Integer
+        Dim 機種コード値 As Integer
         Dim loop_k As Integer
         Dim j As Object = 0
 
         loop_i = index_1
         For loop_k = loop_i To 調査数 - 1
             ' The first byte of each record is the type code, the same byte 航空機性能変更機種表示 reads.
-            loop_j = 太平洋の嵐３SaveData(x_index)
-            If loop_j = 比較 Then
+            機種コード値 = 太平洋の嵐３SaveData(x_index)
+            If 機種コード値 = 比較 Then
                 航空機性能変更航空機名称ComboBox.Items.Add(航空機名(index_1))
                 航空機名インデックスバッファ(0, j) = 航空機名インデックス(0, index_1)
                 航空機名インデックスバッファ(1, j) = 航空機名インデックス(1, index_1)

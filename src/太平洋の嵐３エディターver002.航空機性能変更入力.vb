@@ -76,8 +76,8 @@ Partial Public Class 太平洋の嵐３エディターver002
         End If
     End Sub
     ''' <summary>
-    ''' The ガソリン boxes pass 252 as 泊地無限フラッグ and set "ガソリンの" in 他に伝えたい文字1. Every other box passes 0
-    ''' and sets no label, so keep these two settings together when adding a ガソリン box.
+    ''' The ガソリン boxes pass 252 as 泊地無限フラッグ and set "ガソリンの" in 他に伝えたい文字1. The other boxes in this file pass 0
+    ''' and set no label, so keep these two settings together when adding a ガソリン box.
     ''' </summary>
     Private Sub 偵察ガソリンTextBox_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles 偵察ガソリンTextBox.MouseClick
         航空機性能変更メッセージTextBox.Text = ""

@@ -15,11 +15,10 @@ Partial Public Class 太平洋の嵐３エディターver002
             仮保存稼動機数 = 航空機整備バッファライン(1, カーソルの位置_ｙ)
             TextBox１ライン数値表示(カーソルの位置_ｙ, 航空機整備バッファライン(1, カーソルの位置_ｙ), 0)
             Dim ＭＡＸ数字 As Integer
-            ' Up to six digits are allowed for the computed cap.
-            Dim 桁数 As Integer = 6
-            Dim 入力以前の数値 As Integer = 航空機整備バッファライン(1, カーソルの位置_ｙ)
+            ' 6 is the ready count's own slot, so it is left out of the computed cap.
+            Dim 自身のライン As Integer = 6
 
-            ＭＡＸ数字 = 航空機整備ライン要整備機数ＭＡＸ入力数字計算(カーソルの位置_ｙ, 桁数)
+            ＭＡＸ数字 = 航空機整備ライン要整備機数ＭＡＸ入力数字計算(カーソルの位置_ｙ, 自身のライン)
             ' A cap of zero or less means nothing can be entered, so no dialog opens and the line
             ' is left as it was, with no message.
             If ＭＡＸ数字 > 0 Then
@@ -171,7 +170,6 @@ Partial Public Class 太平洋の嵐３エディターver002
                             ' This cap is a fixed line-wide maximum, not the computed cap used
                             ' when the ready count of an occupied line is edited.
                             Dim ＭＡＸ数字 As Integer = 航空機整備ライン航空機数ＭＡＸ入力数
-                            Dim 入力以前の数値 As Integer = 航空機整備バッファライン(1, カーソルの位置_ｙ)
                             Dim 入力フォーム As New 数値入力フォームver002
                             入力フォーム.Opener = Me
                             FormNumber = 4 '数値入力フォームver002

@@ -507,7 +507,7 @@ Public Class 数値入力フォームver002
     Private Sub 数値入力ＯＫ_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 数値入力ＯＫ_Button.Click
 
         ' An unchanged value never closes the dialog; each branch below only picks which message
-        ' to show, and with 泊地無限フラッグ 4 on FormNumber 4 no message is shown at all.
+        ' to show, and with 泊地無限フラッグ 4 on FormNumber 4 no message is shown for a value of 0.
         If 入力以前の数値 = 合計数字 Then
 
             If FormNumber = 4 Then

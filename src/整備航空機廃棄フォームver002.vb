@@ -5,15 +5,15 @@ Public Class 整備航空機廃棄フォームver002
     Public 航空機整備ライン As Integer
 
     Private Sub 整備航空機廃棄フォームver002_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim tekisuu As String = "整備ライン "
-        Dim tekiziku As String
+        Dim 前置文 As String = "整備ライン "
+        Dim 後置文 As String
         ' 番号 0 means every aircraft on the line; any other value means those awaiting repair.
         If 番号 = 0 Then
-            tekiziku = "の航空機を"
+            後置文 = "の航空機を"
         Else
-            tekiziku = "の要整備機を"
+            後置文 = "の要整備機を"
         End If
-        Label1.Text = tekisuu & 航空機整備ライン & tekiziku
+        Label1.Text = 前置文 & 航空機整備ライン & 後置文
     End Sub
 
     ''' <summary>
