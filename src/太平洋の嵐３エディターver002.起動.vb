@@ -1,10 +1,6 @@
 Partial Public Class 太平洋の嵐３エディターver002
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents オプションOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ヘルプHToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents ToolStripTextBox2 As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents Label69 As System.Windows.Forms.Label
     Friend WithEvents 天候選択アドレスTextBox As System.Windows.Forms.TextBox
     Friend WithEvents 天候表示スイッチCheckBox As System.Windows.Forms.CheckBox
