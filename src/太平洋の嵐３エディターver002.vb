@@ -1,9 +1,9 @@
 Partial Public Class 太平洋の嵐３エディターver002
     Inherits Form
 
-    Public 目的ファイルオープン As Integer = 0 ' ファイル選択ボタン
+    Public 目的ファイルオープン As Integer = 0 ' シナリオ名が確認できたファイルを開いていれば１
 
-    Public ファーストファイルオープン As Integer = 0 ' ファイル選択ボタン
+    Public ファーストファイルオープン As Integer = 0 ' 一度ファイルを開いたら１
 
     ''' <summary>
     ''' A VB array bound is the upper index, not the count. (14 - 1) declares 14 elements,

@@ -316,7 +316,7 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' and 2 pick the name, operational and maintenance columns, and any other x1 changes nothing.
     ''' </summary>
     Private Sub TextBox１ラインバックカラー表示(ByVal x1 As Integer, ByVal line As Integer, ByVal カラーナンバー As Integer)
-        Dim カラー As Object = New Object
+        Dim カラー As Object
         Select Case カラーナンバー
             Case Is = 1
                 カラー = フォームバックカラー
@@ -361,7 +361,7 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' Number 5 here is DarkSlateBlue, while the text box version uses LightSkyBlue.
     ''' </summary>
     Private Sub ラベルラインバックカラー表示(ByVal line As Integer, ByVal カラーナンバー As Integer)
-        Dim カラー As Object = New Object
+        Dim カラー As Object
         Select Case カラーナンバー
             Case Is = 1
                 カラー = フォームバックカラー
@@ -718,14 +718,14 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim y As Integer
         ' Every record from index_1 to 調査数 - 1 is listed, and the save data is not read. The
         ' buffer is packed from 0 so that it matches the combo items.
-        Dim 航空機インデックスバッファ As Object = 0
+        Dim 格納位置 As Object = 0
         x = index_1
         For y = index_1 To 調査数 - 1
             航空機整備航空機名ComboBox.Items.Add(航空機名(index_1))
-            航空機名インデックスバッファ(0, 航空機インデックスバッファ) = 航空機名インデックス(0, index_1)
-            航空機名インデックスバッファ(1, 航空機インデックスバッファ) = 航空機名インデックス(1, index_1)
-            航空機名インデックスバッファ(2, 航空機インデックスバッファ) = 航空機名インデックス(2, index_1)
-            航空機インデックスバッファ += 1
+            航空機名インデックスバッファ(0, 格納位置) = 航空機名インデックス(0, index_1)
+            航空機名インデックスバッファ(1, 格納位置) = 航空機名インデックス(1, index_1)
+            航空機名インデックスバッファ(2, 格納位置) = 航空機名インデックス(2, index_1)
+            格納位置 += 1
             x_index = x_index + 90
             index_1 = index_1 + 1
         Next
@@ -742,16 +742,16 @@ Partial Public Class 太平洋の嵐３エディターver002
         Dim y As Integer
         ' The buffer is filled from 0 upward, so combo item i matches 航空機名インデックスバッファ(*, i), and
         ' the record index is not used for this.
-        Dim 航空機インデックスバッファ As Object = 0
+        Dim 格納位置 As Object = 0
         x = index_1
         For y = index_1 To 調査数 - 1
             temp = 太平洋の嵐３SaveData(x_index)
             If temp = 比較 Then
                 航空機整備航空機名ComboBox.Items.Add(航空機名(index_1))
-                航空機名インデックスバッファ(0, 航空機インデックスバッファ) = 航空機名インデックス(0, index_1)
-                航空機名インデックスバッファ(1, 航空機インデックスバッファ) = 航空機名インデックス(1, index_1)
-                航空機名インデックスバッファ(2, 航空機インデックスバッファ) = 航空機名インデックス(2, index_1)
-                航空機インデックスバッファ += 1
+                航空機名インデックスバッファ(0, 格納位置) = 航空機名インデックス(0, index_1)
+                航空機名インデックスバッファ(1, 格納位置) = 航空機名インデックス(1, index_1)
+                航空機名インデックスバッファ(2, 格納位置) = 航空機名インデックス(2, index_1)
+                格納位置 += 1
             End If
             x_index = x_index + 90
             index_1 = index_1 + 1
