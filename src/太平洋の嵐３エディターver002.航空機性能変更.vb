@@ -303,14 +303,14 @@ Partial Public Class 太平洋の嵐３エディターver002
     ''' </summary>
     Private Sub 航空機名データセット(ByVal セットナンバー As Integer, ByVal 軍選択 As Integer, ByVal 機種選択 As Integer)
         Dim index_1 As Integer
-        Dim 調査数 As Integer
+        Dim 調査終了番号 As Integer
         Dim 機種コードチェック As UInteger
         航空機性能変更航空機名称ComboBox.Items.Clear()
         Select Case セットナンバー
             Case 0
                 index_1 = 0
-                調査数 = 81
-                航空機全調査(航空機データ起点インデックス, 調査数, index_1)
+                調査終了番号 = 81
+                航空機全調査(航空機データ起点インデックス, 調査終了番号, index_1)
                 航空機性能変更航空機名称ComboBox.ResetText()
             Case 1
                 ' Row 0 gives 対潜哨戒機 and 陸上偵察機 the same code &H63, so a code scan cannot tell them
@@ -321,42 +321,42 @@ Partial Public Class 太平洋の嵐３エディターver002
                     ' (90) = 47, and 6977 − 77 × 90 and 4367 − 48 × 90 also give 47, so all these
                     ' offsets assume 90-byte records counted from one base.
                     index_1 = 40
-                    調査数 = 41
-                    航空機機種別比較調査(3647, 調査数, &H63, index_1)
+                    調査終了番号 = 41
+                    航空機機種別比較調査(3647, 調査終了番号, &H63, index_1)
                     航空機性能変更航空機名称ComboBox.ResetText()
                 ElseIf 機種選択 = 8 Then
                     index_1 = 77
-                    調査数 = 80
-                    航空機機種別比較調査(6977, 調査数, &H63, index_1)
+                    調査終了番号 = 80
+                    航空機機種別比較調査(6977, 調査終了番号, &H63, index_1)
                     航空機性能変更航空機名称ComboBox.ResetText()
                 Else
                     index_1 = 0
-                    調査数 = 81
+                    調査終了番号 = 81
                     機種コードチェック = 機種コード(0, 機種選択)
-                    航空機機種別比較調査(航空機データ起点インデックス, 調査数, 機種コードチェック, index_1)
+                    航空機機種別比較調査(航空機データ起点インデックス, 調査終了番号, 機種コードチェック, index_1)
                     航空機性能変更航空機名称ComboBox.ResetText()
                 End If
             Case 2
                 index_1 = 0
-                調査数 = 48
-                航空機全調査(航空機データ起点インデックス, 調査数, index_1)
+                調査終了番号 = 48
+                航空機全調査(航空機データ起点インデックス, 調査終了番号, index_1)
                 航空機性能変更航空機名称ComboBox.ResetText()
             Case 3
                 index_1 = 0
-                調査数 = 48
+                調査終了番号 = 48
                 機種コードチェック = 機種コード(軍選択, 機種選択)
-                航空機機種別比較調査(航空機データ起点インデックス, 調査数, 機種コードチェック, index_1)
+                航空機機種別比較調査(航空機データ起点インデックス, 調査終了番号, 機種コードチェック, index_1)
                 航空機性能変更航空機名称ComboBox.ResetText()
             Case 4
                 index_1 = 48
-                調査数 = 81
-                航空機全調査(4367, 調査数, index_1)
+                調査終了番号 = 81
+                航空機全調査(4367, 調査終了番号, index_1)
                 航空機性能変更航空機名称ComboBox.ResetText()
             Case 5
                 index_1 = 48
-                調査数 = 81
+                調査終了番号 = 81
                 機種コードチェック = 機種コード(軍選択, 機種選択)
-                航空機機種別比較調査(4367, 調査数, 機種コードチェック, index_1)
+                航空機機種別比較調査(4367, 調査終了番号, 機種コードチェック, index_1)
                 航空機性能変更航空機名称ComboBox.ResetText()
         End Select
     End Sub '機種別軍別航空機名セット
@@ -364,15 +364,15 @@ Partial Public Class 太平洋の嵐３エディターver002
 #Region "航空機名データセットプロシージャー"
 
     ''' <summary>
-    ''' Lists every record from index_1 to 調査数 − 1. The buffer fills from slot 0 in the same order
+    ''' Lists every record from index_1 to 調査終了番号 − 1. The buffer fills from slot 0 in the same order
     ''' as Items.Add, because the name combo's SelectedIndex is used directly as the buffer column.
     ''' </summary>
-    Private Sub 航空機全調査(ByVal x_index As Integer, ByVal 調査数 As Integer, ByVal index_1 As Integer)
+    Private Sub 航空機全調査(ByVal x_index As Integer, ByVal 調査終了番号 As Integer, ByVal index_1 As Integer)
         Dim loop_i As Integer
         Dim loop_j As Integer
         Dim j As Object = 0
         loop_i = index_1
-        For loop_j = loop_i To 調査数 - 1
+        For loop_j = loop_i To 調査終了番号 - 1
             航空機性能変更航空機名称ComboBox.Items.Add(航空機名(index_1))
             航空機名インデックスバッファ(0, j) = 航空機名インデックス(0, index_1)
             航空機名インデックスバッファ(1, j) = 航空機名インデックス(1, index_1)
@@ -384,18 +384,18 @@ Partial Public Class 太平洋の嵐３エディターver002
     End Sub
 
     ''' <summary>
-    ''' Scans records index_1 up to 調査数 − 1, so 調査数 is an end index, not a count. Only records whose
+    ''' Scans records index_1 up to 調査終了番号 − 1. Only records whose
     ''' first byte equals 比較 are listed. Matches are packed into the buffer from slot 0, so buffer
     ''' slot n belongs to combo item n.
     ''' </summary>
-    Private Sub 航空機機種別比較調査(ByVal x_index As Integer, ByVal 調査数 As Integer, ByVal 比較 As Integer, ByVal index_1 As Integer)
+    Private Sub 航空機機種別比較調査(ByVal x_index As Integer, ByVal 調査終了番号 As Integer, ByVal 比較 As Integer, ByVal index_1 As Integer)
         Dim loop_i As Integer
         Dim 機種コード値 As Integer
         Dim loop_k As Integer
         Dim j As Object = 0
 
         loop_i = index_1
-        For loop_k = loop_i To 調査数 - 1
+        For loop_k = loop_i To 調査終了番号 - 1
             ' The first byte of each record is the type code, the same byte 航空機性能変更機種表示 reads.
             機種コード値 = 太平洋の嵐３SaveData(x_index)
             If 機種コード値 = 比較 Then

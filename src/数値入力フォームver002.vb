@@ -356,16 +356,16 @@ Public Class 数値入力フォームver002
     End Sub
 
     ''' <summary>
-    ''' The parameter carries a digit position from 1 to 6, not a key value; position n adds 10 to
+    ''' 桁位置 runs from 1 to 6; position n adds 10 to
     ''' the power n minus 1, so position 3 adds 100.
     ''' </summary>
-    Private Sub 桁数アップ(ByVal キー入力文字 As Integer)
+    Private Sub 桁数アップ(ByVal 桁位置 As Integer)
 
         Dim 確認数字 As Integer = 0
 
         確認数字 = 合計数字
 
-        Select Case キー入力文字
+        Select Case 桁位置
 
             Case 1 : 確認数字 = 確認数字 + 1 '  合計数字 +  1
             Case 2 : 確認数字 = 確認数字 + 10 '  合計数字 + 10
@@ -404,13 +404,13 @@ Public Class 数値入力フォームver002
     ''' <summary>
     ''' Uses the same position numbering as 桁数アップ, subtracting 10 to the power n minus 1.
     ''' </summary>
-    Private Sub 桁数ダウン(ByVal キー入力文字 As Integer)
+    Private Sub 桁数ダウン(ByVal 桁位置 As Integer)
 
         Dim 判定 As Integer = 0
 
         Dim ダウン数 As Integer = 0
 
-        Select Case キー入力文字
+        Select Case 桁位置
 
             ' A step is taken only when the total is at least that step, so the total never goes
             ' negative; 35 with the hundreds button stays 35.
